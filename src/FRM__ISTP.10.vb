@@ -48,10 +48,6 @@ Partial Public Class FRM__ISTP
                         vuota = edPz_Columns5.Text
                     End If
             End Select
-            'nuovo comportamento da apprendere per lo zoom senza descrizione
-            Campo = InStr(edPz_Columns1.Text, ".") - 1
-            tabella = Mid(edPz_Columns1.Text, 1, Campo)
-            vuota = edPz_Columns1.Text
             'nuova verifica per controllare se è stato selezionato .TB_
             If (Left(vuota, 3).ToUpper = "TAB" And Mid(vuota, 8, 7).ToUpper = ".TB_COD" And Mid(vuota, 4, 4).ToUpper = Mid(vuota, 15, 4).ToUpper) Then
                 ' se il tipo bene non è passato il pointer si perde
@@ -64,7 +60,7 @@ Partial Public Class FRM__ISTP
                 End If
             Else
                 'nessun caso particolare
-                ApriZoomTabellaS(1, tabella, vuota)
+                ApriZoomTabellaS(i, tabella, vuota)
             End If
         Catch ex As Exception
             ' Errors are reported through GestError. The returned text is not used further.

@@ -51,7 +51,7 @@ Partial Public Class FRM__ISTP
                     ' is non-empty and differs from the value already held for parameter i, so an
                     ' empty result leaves the stored value unchanged.
                     NTSZOOM.ZoomStrIn("ZOOMANAGRAC", DittaCorrente, ana)
-                    If NTSZOOM.strIn <> getPz_Val(i) And NTSZOOM.strIn <> "" Then setPz_Vals(i)
+                    If NTSZOOM.strIn <> getPz_Vals(i) And NTSZOOM.strIn <> "" Then setPz_Vals(i)
                 ' PRIANA.PA_CONTO opens its own zoom, separate from the account fields above.
                 Case "PRIANA.PA_CONTO"
                     NTSZOOM.ZoomStrIn("ZOOMANAGCA", DittaCorrente, ana)

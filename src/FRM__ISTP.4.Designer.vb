@@ -3,220 +3,220 @@ Partial Class FRM__ISTP
 
     Public Overridable Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Me.pnTop = New SytaVan.SOLNONEXPanel
-        Me.fmFiltri = New SytaVan.SOLNONEXGroupBox
-        Me.lbPz_strOprel2 = New SytaVan.SOLNONEXLabel
-        Me.edPz_strOprel2 = New SytaVan.SOLNONEXTextBoxStr
-        Me.cmdOpNot = New SytaVan.SOLNONEXButton
-        Me.cmdOpOr = New SytaVan.SOLNONEXButton
-        Me.cmdOpAnd = New SytaVan.SOLNONEXButton
-        Me.cmdChiudip = New SytaVan.SOLNONEXButton
-        Me.cmdAprip = New SytaVan.SOLNONEXButton
-        Me.tsFiltri = New SytaVan.SOLNONEXTabControl
-        Me.SolnonexTabPage1 = New SytaVan.SOLNONEXTabPage
-        Me.pnPag1 = New SytaVan.SOLNONEXPanel
-        Me.lbPz_Val1 = New SytaVan.SOLNONEXLabel
-        Me.lbPz_Op1 = New SytaVan.SOLNONEXLabel
-        Me.lbPz_Tipo1 = New SytaVan.SOLNONEXLabel
-        Me.lbPz_Column1 = New SytaVan.SOLNONEXLabel
-        Me.lb5 = New SytaVan.SOLNONEXLabel
-        Me.lb4 = New SytaVan.SOLNONEXLabel
-        Me.lb3 = New SytaVan.SOLNONEXLabel
-        Me.lb2 = New SytaVan.SOLNONEXLabel
-        Me.lb1 = New SytaVan.SOLNONEXLabel
-        Me.cmdnFiltro5 = New SytaVan.SOLNONEXButton
-        Me.cmdnFiltro4 = New SytaVan.SOLNONEXButton
-        Me.cmdnFiltro3 = New SytaVan.SOLNONEXButton
-        Me.cmdnFiltro2 = New SytaVan.SOLNONEXButton
-        Me.cmdnFiltro1 = New SytaVan.SOLNONEXButton
-        Me.edPz_Val5 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Val4 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Val3 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Val2 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Val1 = New SytaVan.SOLNONEXTextBoxStr
-        Me.cbPz_Op5 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Op4 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Op3 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Op2 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Op1 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Tipo5 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Tipo4 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Tipo3 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Tipo2 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Tipo1 = New SytaVan.SOLNONEXComboBox
-        Me.edPz_Column5 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Column4 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Column3 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Column2 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Column1 = New SytaVan.SOLNONEXTextBoxStr
-        Me.lbPz_Descam1 = New SytaVan.SOLNONEXLabel
-        Me.edPz_Descam5 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Descam4 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Descam3 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Descam2 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Descam1 = New SytaVan.SOLNONEXTextBoxStr
-        Me.SolnonexTabPage2 = New SytaVan.SOLNONEXTabPage
-        Me.pnPag2 = New SytaVan.SOLNONEXPanel
-        Me.lbPz_Val6 = New SytaVan.SOLNONEXLabel
-        Me.lbPz_Op6 = New SytaVan.SOLNONEXLabel
-        Me.lbPz_Tipo6 = New SytaVan.SOLNONEXLabel
-        Me.lbPz_Column6 = New SytaVan.SOLNONEXLabel
-        Me.lb10 = New SytaVan.SOLNONEXLabel
-        Me.lb9 = New SytaVan.SOLNONEXLabel
-        Me.lb8 = New SytaVan.SOLNONEXLabel
-        Me.lb7 = New SytaVan.SOLNONEXLabel
-        Me.lb6 = New SytaVan.SOLNONEXLabel
-        Me.cmdnFiltro10 = New SytaVan.SOLNONEXButton
-        Me.cmdnFiltro9 = New SytaVan.SOLNONEXButton
-        Me.cmdnFiltro8 = New SytaVan.SOLNONEXButton
-        Me.cmdnFiltro7 = New SytaVan.SOLNONEXButton
-        Me.cmdnFiltro6 = New SytaVan.SOLNONEXButton
-        Me.edPz_Val10 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Val9 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Val8 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Val7 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Val6 = New SytaVan.SOLNONEXTextBoxStr
-        Me.cbPz_Op10 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Op9 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Op8 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Op7 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Op6 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Tipo10 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Tipo9 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Tipo8 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Tipo7 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Tipo6 = New SytaVan.SOLNONEXComboBox
-        Me.edPz_Column10 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Column9 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Column8 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Column7 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Column6 = New SytaVan.SOLNONEXTextBoxStr
-        Me.lbPz_Descam6 = New SytaVan.SOLNONEXLabel
-        Me.edPz_Descam10 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Descam9 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Descam8 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Descam7 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Descam6 = New SytaVan.SOLNONEXTextBoxStr
-        Me.SolnonexTabPage3 = New SytaVan.SOLNONEXTabPage
-        Me.pnPage3 = New SytaVan.SOLNONEXPanel
-        Me.lbPz_Val11 = New SytaVan.SOLNONEXLabel
-        Me.lbPz_Op11 = New SytaVan.SOLNONEXLabel
-        Me.lbPz_Tipo11 = New SytaVan.SOLNONEXLabel
-        Me.lbPz_Column11 = New SytaVan.SOLNONEXLabel
-        Me.lb15 = New SytaVan.SOLNONEXLabel
-        Me.lb14 = New SytaVan.SOLNONEXLabel
-        Me.lb13 = New SytaVan.SOLNONEXLabel
-        Me.lb12 = New SytaVan.SOLNONEXLabel
-        Me.lb11 = New SytaVan.SOLNONEXLabel
-        Me.cmdnFiltro15 = New SytaVan.SOLNONEXButton
-        Me.cmdnFiltro14 = New SytaVan.SOLNONEXButton
-        Me.cmdnFiltro13 = New SytaVan.SOLNONEXButton
-        Me.cmdnFiltro12 = New SytaVan.SOLNONEXButton
-        Me.cmdnFiltro11 = New SytaVan.SOLNONEXButton
-        Me.edPz_Val15 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Val14 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Val13 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Val12 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Val11 = New SytaVan.SOLNONEXTextBoxStr
-        Me.cbPz_Op15 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Op14 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Op13 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Op12 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Op11 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Tipo15 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Tipo14 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Tipo13 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Tipo12 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Tipo11 = New SytaVan.SOLNONEXComboBox
-        Me.edPz_Column15 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Column14 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Column13 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Column12 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Column11 = New SytaVan.SOLNONEXTextBoxStr
-        Me.lbPz_Descam11 = New SytaVan.SOLNONEXLabel
-        Me.edPz_Descam15 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Descam14 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Descam13 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Descam12 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Descam11 = New SytaVan.SOLNONEXTextBoxStr
-        Me.SolnonexTabPage4 = New SytaVan.SOLNONEXTabPage
-        Me.SolnonexPanel1 = New SytaVan.SOLNONEXPanel
-        Me.lbPz_Vals1 = New SytaVan.SOLNONEXLabel
-        Me.lbPz_Ops1 = New SytaVan.SOLNONEXLabel
-        Me.lbPz_Tipos1 = New SytaVan.SOLNONEXLabel
-        Me.lbPz_Columns1 = New SytaVan.SOLNONEXLabel
-        Me.lbSubQ5 = New SytaVan.SOLNONEXLabel
-        Me.lbSubQ4 = New SytaVan.SOLNONEXLabel
-        Me.lbSubQ3 = New SytaVan.SOLNONEXLabel
-        Me.lbSubQ2 = New SytaVan.SOLNONEXLabel
-        Me.lbSubQ1 = New SytaVan.SOLNONEXLabel
-        Me.cmdnFiltros5 = New SytaVan.SOLNONEXButton
-        Me.cmdnFiltros4 = New SytaVan.SOLNONEXButton
-        Me.cmdnFiltros3 = New SytaVan.SOLNONEXButton
-        Me.cmdnFiltros2 = New SytaVan.SOLNONEXButton
-        Me.cmdnFiltros1 = New SytaVan.SOLNONEXButton
-        Me.edPz_Vals5 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Vals4 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Vals3 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Vals2 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Vals1 = New SytaVan.SOLNONEXTextBoxStr
-        Me.cbPz_Ops5 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Ops4 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Ops3 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Ops2 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Ops1 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Tipos5 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Tipos4 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Tipos3 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Tipos2 = New SytaVan.SOLNONEXComboBox
-        Me.cbPz_Tipos1 = New SytaVan.SOLNONEXComboBox
-        Me.edPz_Columns5 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Columns4 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Columns3 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Columns2 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Columns1 = New SytaVan.SOLNONEXTextBoxStr
-        Me.lbPz_Descams1 = New SytaVan.SOLNONEXLabel
-        Me.edPz_Descams5 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Descams4 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Descams3 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Descams2 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Descams1 = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_strOprel = New SytaVan.SOLNONEXTextBoxStr
-        Me.lbDisplayfiltri2 = New SytaVan.SOLNONEXLabel
-        Me.lbDisplayfiltri1 = New SytaVan.SOLNONEXLabel
-        Me.lbPz_Sqlsql = New SytaVan.SOLNONEXLabel
-        Me.edPz_Sqlsql = New SytaVan.SOLNONEXMemoBox
-        Me.edPz_maintab = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Titstam = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Nomrpt = New SytaVan.SOLNONEXTextBoxStr
-        Me.edPz_Codform = New SytaVan.SOLNONEXTextBoxNum
-        Me.lbPz_maintab = New SytaVan.SOLNONEXLabel
-        Me.lbPz_Nomrpt = New SytaVan.SOLNONEXLabel
-        Me.lbPz_Titstam = New SytaVan.SOLNONEXLabel
-        Me.lbPz_Codform = New SytaVan.SOLNONEXLabel
-        Me.SolnonexBarManager1 = New SytaVan.SOLNONEXBarManager
-        Me.tlbMain = New SytaVan.SOLNONEXBar
-        Me.tlbNuovo = New SytaVan.SOLNONEXBarButtonItem
-        Me.tlbDuplica = New SytaVan.SOLNONEXBarButtonItem
-        Me.tlbSalva = New SytaVan.SOLNONEXBarButtonItem
-        Me.tlbRipristina = New SytaVan.SOLNONEXBarButtonItem
-        Me.tlbCancella = New SytaVan.SOLNONEXBarButtonItem
-        Me.tlbZoom = New SytaVan.SOLNONEXBarButtonItem
-        Me.tlbAccessi = New SytaVan.SOLNONEXBarButtonItem
-        Me.tlbPrimo = New SytaVan.SOLNONEXBarButtonItem
-        Me.tlbPrecedente = New SytaVan.SOLNONEXBarButtonItem
-        Me.tlbSuccessivo = New SytaVan.SOLNONEXBarButtonItem
-        Me.tlbUltimo = New SytaVan.SOLNONEXBarButtonItem
-        Me.tlbGuida = New SytaVan.SOLNONEXBarButtonItem
-        Me.tlbEsci = New SytaVan.SOLNONEXBarButtonItem
+        Me.pnTop = New SytaVan.NTSPanel
+        Me.fmFiltri = New SytaVan.NTSGroupBox
+        Me.lbPz_strOprel2 = New SytaVan.NTSLabel
+        Me.edPz_strOprel2 = New SytaVan.NTSTextBoxStr
+        Me.cmdOpNot = New SytaVan.NTSButton
+        Me.cmdOpOr = New SytaVan.NTSButton
+        Me.cmdOpAnd = New SytaVan.NTSButton
+        Me.cmdChiudip = New SytaVan.NTSButton
+        Me.cmdAprip = New SytaVan.NTSButton
+        Me.tsFiltri = New SytaVan.NTSTabControl
+        Me.SolnonexTabPage1 = New SytaVan.NTSTabPage
+        Me.pnPag1 = New SytaVan.NTSPanel
+        Me.lbPz_Val1 = New SytaVan.NTSLabel
+        Me.lbPz_Op1 = New SytaVan.NTSLabel
+        Me.lbPz_Tipo1 = New SytaVan.NTSLabel
+        Me.lbPz_Column1 = New SytaVan.NTSLabel
+        Me.lb5 = New SytaVan.NTSLabel
+        Me.lb4 = New SytaVan.NTSLabel
+        Me.lb3 = New SytaVan.NTSLabel
+        Me.lb2 = New SytaVan.NTSLabel
+        Me.lb1 = New SytaVan.NTSLabel
+        Me.cmdnFiltro5 = New SytaVan.NTSButton
+        Me.cmdnFiltro4 = New SytaVan.NTSButton
+        Me.cmdnFiltro3 = New SytaVan.NTSButton
+        Me.cmdnFiltro2 = New SytaVan.NTSButton
+        Me.cmdnFiltro1 = New SytaVan.NTSButton
+        Me.edPz_Val5 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Val4 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Val3 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Val2 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Val1 = New SytaVan.NTSTextBoxStr
+        Me.cbPz_Op5 = New SytaVan.NTSComboBox
+        Me.cbPz_Op4 = New SytaVan.NTSComboBox
+        Me.cbPz_Op3 = New SytaVan.NTSComboBox
+        Me.cbPz_Op2 = New SytaVan.NTSComboBox
+        Me.cbPz_Op1 = New SytaVan.NTSComboBox
+        Me.cbPz_Tipo5 = New SytaVan.NTSComboBox
+        Me.cbPz_Tipo4 = New SytaVan.NTSComboBox
+        Me.cbPz_Tipo3 = New SytaVan.NTSComboBox
+        Me.cbPz_Tipo2 = New SytaVan.NTSComboBox
+        Me.cbPz_Tipo1 = New SytaVan.NTSComboBox
+        Me.edPz_Column5 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Column4 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Column3 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Column2 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Column1 = New SytaVan.NTSTextBoxStr
+        Me.lbPz_Descam1 = New SytaVan.NTSLabel
+        Me.edPz_Descam5 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Descam4 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Descam3 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Descam2 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Descam1 = New SytaVan.NTSTextBoxStr
+        Me.NtsTabPage2 = New SytaVan.NTSTabPage
+        Me.pnPag2 = New SytaVan.NTSPanel
+        Me.lbPz_Val6 = New SytaVan.NTSLabel
+        Me.lbPz_Op6 = New SytaVan.NTSLabel
+        Me.lbPz_Tipo6 = New SytaVan.NTSLabel
+        Me.lbPz_Column6 = New SytaVan.NTSLabel
+        Me.lb10 = New SytaVan.NTSLabel
+        Me.lb9 = New SytaVan.NTSLabel
+        Me.lb8 = New SytaVan.NTSLabel
+        Me.lb7 = New SytaVan.NTSLabel
+        Me.lb6 = New SytaVan.NTSLabel
+        Me.cmdnFiltro10 = New SytaVan.NTSButton
+        Me.cmdnFiltro9 = New SytaVan.NTSButton
+        Me.cmdnFiltro8 = New SytaVan.NTSButton
+        Me.cmdnFiltro7 = New SytaVan.NTSButton
+        Me.cmdnFiltro6 = New SytaVan.NTSButton
+        Me.edPz_Val10 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Val9 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Val8 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Val7 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Val6 = New SytaVan.NTSTextBoxStr
+        Me.cbPz_Op10 = New SytaVan.NTSComboBox
+        Me.cbPz_Op9 = New SytaVan.NTSComboBox
+        Me.cbPz_Op8 = New SytaVan.NTSComboBox
+        Me.cbPz_Op7 = New SytaVan.NTSComboBox
+        Me.cbPz_Op6 = New SytaVan.NTSComboBox
+        Me.cbPz_Tipo10 = New SytaVan.NTSComboBox
+        Me.cbPz_Tipo9 = New SytaVan.NTSComboBox
+        Me.cbPz_Tipo8 = New SytaVan.NTSComboBox
+        Me.cbPz_Tipo7 = New SytaVan.NTSComboBox
+        Me.cbPz_Tipo6 = New SytaVan.NTSComboBox
+        Me.edPz_Column10 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Column9 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Column8 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Column7 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Column6 = New SytaVan.NTSTextBoxStr
+        Me.lbPz_Descam6 = New SytaVan.NTSLabel
+        Me.edPz_Descam10 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Descam9 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Descam8 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Descam7 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Descam6 = New SytaVan.NTSTextBoxStr
+        Me.NtsTabPage3 = New SytaVan.NTSTabPage
+        Me.pnPage3 = New SytaVan.NTSPanel
+        Me.lbPz_Val11 = New SytaVan.NTSLabel
+        Me.lbPz_Op11 = New SytaVan.NTSLabel
+        Me.lbPz_Tipo11 = New SytaVan.NTSLabel
+        Me.lbPz_Column11 = New SytaVan.NTSLabel
+        Me.lb15 = New SytaVan.NTSLabel
+        Me.lb14 = New SytaVan.NTSLabel
+        Me.lb13 = New SytaVan.NTSLabel
+        Me.lb12 = New SytaVan.NTSLabel
+        Me.lb11 = New SytaVan.NTSLabel
+        Me.cmdnFiltro15 = New SytaVan.NTSButton
+        Me.cmdnFiltro14 = New SytaVan.NTSButton
+        Me.cmdnFiltro13 = New SytaVan.NTSButton
+        Me.cmdnFiltro12 = New SytaVan.NTSButton
+        Me.cmdnFiltro11 = New SytaVan.NTSButton
+        Me.edPz_Val15 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Val14 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Val13 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Val12 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Val11 = New SytaVan.NTSTextBoxStr
+        Me.cbPz_Op15 = New SytaVan.NTSComboBox
+        Me.cbPz_Op14 = New SytaVan.NTSComboBox
+        Me.cbPz_Op13 = New SytaVan.NTSComboBox
+        Me.cbPz_Op12 = New SytaVan.NTSComboBox
+        Me.cbPz_Op11 = New SytaVan.NTSComboBox
+        Me.cbPz_Tipo15 = New SytaVan.NTSComboBox
+        Me.cbPz_Tipo14 = New SytaVan.NTSComboBox
+        Me.cbPz_Tipo13 = New SytaVan.NTSComboBox
+        Me.cbPz_Tipo12 = New SytaVan.NTSComboBox
+        Me.cbPz_Tipo11 = New SytaVan.NTSComboBox
+        Me.edPz_Column15 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Column14 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Column13 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Column12 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Column11 = New SytaVan.NTSTextBoxStr
+        Me.lbPz_Descam11 = New SytaVan.NTSLabel
+        Me.edPz_Descam15 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Descam14 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Descam13 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Descam12 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Descam11 = New SytaVan.NTSTextBoxStr
+        Me.NtsTabPage4 = New SytaVan.NTSTabPage
+        Me.NtsPanel1 = New SytaVan.NTSPanel
+        Me.lbPz_Vals1 = New SytaVan.NTSLabel
+        Me.lbPz_Ops1 = New SytaVan.NTSLabel
+        Me.lbPz_Tipos1 = New SytaVan.NTSLabel
+        Me.lbPz_Columns1 = New SytaVan.NTSLabel
+        Me.lbSubQ5 = New SytaVan.NTSLabel
+        Me.lbSubQ4 = New SytaVan.NTSLabel
+        Me.lbSubQ3 = New SytaVan.NTSLabel
+        Me.lbSubQ2 = New SytaVan.NTSLabel
+        Me.lbSubQ1 = New SytaVan.NTSLabel
+        Me.cmdnFiltros5 = New SytaVan.NTSButton
+        Me.cmdnFiltros4 = New SytaVan.NTSButton
+        Me.cmdnFiltros3 = New SytaVan.NTSButton
+        Me.cmdnFiltros2 = New SytaVan.NTSButton
+        Me.cmdnFiltros1 = New SytaVan.NTSButton
+        Me.edPz_Vals5 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Vals4 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Vals3 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Vals2 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Vals1 = New SytaVan.NTSTextBoxStr
+        Me.cbPz_Ops5 = New SytaVan.NTSComboBox
+        Me.cbPz_Ops4 = New SytaVan.NTSComboBox
+        Me.cbPz_Ops3 = New SytaVan.NTSComboBox
+        Me.cbPz_Ops2 = New SytaVan.NTSComboBox
+        Me.cbPz_Ops1 = New SytaVan.NTSComboBox
+        Me.cbPz_Tipos5 = New SytaVan.NTSComboBox
+        Me.cbPz_Tipos4 = New SytaVan.NTSComboBox
+        Me.cbPz_Tipos3 = New SytaVan.NTSComboBox
+        Me.cbPz_Tipos2 = New SytaVan.NTSComboBox
+        Me.cbPz_Tipos1 = New SytaVan.NTSComboBox
+        Me.edPz_Columns5 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Columns4 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Columns3 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Columns2 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Columns1 = New SytaVan.NTSTextBoxStr
+        Me.lbPz_Descams1 = New SytaVan.NTSLabel
+        Me.edPz_Descams5 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Descams4 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Descams3 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Descams2 = New SytaVan.NTSTextBoxStr
+        Me.edPz_Descams1 = New SytaVan.NTSTextBoxStr
+        Me.edPz_strOprel = New SytaVan.NTSTextBoxStr
+        Me.lbDisplayfiltri2 = New SytaVan.NTSLabel
+        Me.lbDisplayfiltri1 = New SytaVan.NTSLabel
+        Me.lbPz_Sqlsql = New SytaVan.NTSLabel
+        Me.edPz_Sqlsql = New SytaVan.NTSMemoBox
+        Me.edPz_maintab = New SytaVan.NTSTextBoxStr
+        Me.edPz_Titstam = New SytaVan.NTSTextBoxStr
+        Me.edPz_Nomrpt = New SytaVan.NTSTextBoxStr
+        Me.edPz_Codform = New SytaVan.NTSTextBoxNum
+        Me.lbPz_maintab = New SytaVan.NTSLabel
+        Me.lbPz_Nomrpt = New SytaVan.NTSLabel
+        Me.lbPz_Titstam = New SytaVan.NTSLabel
+        Me.lbPz_Codform = New SytaVan.NTSLabel
+        Me.NtsBarManager1 = New SytaVan.NTSBarManager
+        Me.tlbMain = New SytaVan.NTSBar
+        Me.tlbNuovo = New SytaVan.NTSBarButtonItem
+        Me.tlbDuplica = New SytaVan.NTSBarButtonItem
+        Me.tlbSalva = New SytaVan.NTSBarButtonItem
+        Me.tlbRipristina = New SytaVan.NTSBarButtonItem
+        Me.tlbCancella = New SytaVan.NTSBarButtonItem
+        Me.tlbZoom = New SytaVan.NTSBarButtonItem
+        Me.tlbAccessi = New SytaVan.NTSBarButtonItem
+        Me.tlbPrimo = New SytaVan.NTSBarButtonItem
+        Me.tlbPrecedente = New SytaVan.NTSBarButtonItem
+        Me.tlbSuccessivo = New SytaVan.NTSBarButtonItem
+        Me.tlbUltimo = New SytaVan.NTSBarButtonItem
+        Me.tlbGuida = New SytaVan.NTSBarButtonItem
+        Me.tlbEsci = New SytaVan.NTSBarButtonItem
         Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl
         Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl
         Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl
         Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl
-        Me.lbPz_xlsfile = New SytaVan.SOLNONEXLabel
-        Me.edPz_xlsfile = New SytaVan.SOLNONEXTextBoxStr
-        Me.lbPz_xlsfoglio = New SytaVan.SOLNONEXLabel
-        Me.edPz_xlsfoglio = New SytaVan.SOLNONEXTextBoxStr
+        Me.lbPz_xlsfile = New SytaVan.NTSLabel
+        Me.edPz_xlsfile = New SytaVan.NTSTextBoxStr
+        Me.lbPz_xlsfoglio = New SytaVan.NTSLabel
+        Me.edPz_xlsfoglio = New SytaVan.NTSTextBoxStr
         CType(Me.dttSmartArt, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pnTop, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.pnTop.SuspendLayout()
@@ -253,7 +253,7 @@ Partial Class FRM__ISTP
         CType(Me.edPz_Descam3.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.edPz_Descam2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.edPz_Descam1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.SolnonexTabPage2.SuspendLayout()
+        Me.NtsTabPage2.SuspendLayout()
         CType(Me.pnPag2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.pnPag2.SuspendLayout()
         CType(Me.edPz_Val10.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -281,7 +281,7 @@ Partial Class FRM__ISTP
         CType(Me.edPz_Descam8.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.edPz_Descam7.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.edPz_Descam6.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.SolnonexTabPage3.SuspendLayout()
+        Me.NtsTabPage3.SuspendLayout()
         CType(Me.pnPage3, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.pnPage3.SuspendLayout()
         CType(Me.edPz_Val15.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -309,9 +309,9 @@ Partial Class FRM__ISTP
         CType(Me.edPz_Descam13.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.edPz_Descam12.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.edPz_Descam11.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.SolnonexTabPage4.SuspendLayout()
-        CType(Me.SolnonexPanel1, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.SolnonexPanel1.SuspendLayout()
+        Me.NtsTabPage4.SuspendLayout()
+        CType(Me.NtsPanel1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.NtsPanel1.SuspendLayout()
         CType(Me.edPz_Vals5.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.edPz_Vals4.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.edPz_Vals3.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -343,7 +343,7 @@ Partial Class FRM__ISTP
         CType(Me.edPz_Titstam.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.edPz_Nomrpt.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.edPz_Codform.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SolnonexBarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NtsBarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.edPz_xlsfile.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.edPz_xlsfoglio.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -387,7 +387,7 @@ Partial Class FRM__ISTP
         Me.pnTop.Dock = System.Windows.Forms.DockStyle.Fill
         Me.pnTop.Location = New System.Drawing.Point(0, 30)
         Me.pnTop.Name = "pnTop"
-        Me.pnTop.SOLNONEXActiveTrasparency = True
+        Me.pnTop.NTSActiveTrasparency = True
         Me.pnTop.Size = New System.Drawing.Size(738, 428)
         Me.pnTop.TabIndex = 5
         Me.pnTop.Text = "SolnonexPanel2"
@@ -421,7 +421,7 @@ Partial Class FRM__ISTP
         Me.lbPz_strOprel2.BackColor = System.Drawing.Color.Transparent
         Me.lbPz_strOprel2.Location = New System.Drawing.Point(12, 59)
         Me.lbPz_strOprel2.Name = "lbPz_strOprel2"
-        Me.lbPz_strOprel2.SOLNONEXDbField = ""
+        Me.lbPz_strOprel2.NTSDbField = ""
         Me.lbPz_strOprel2.Size = New System.Drawing.Size(53, 13)
         Me.lbPz_strOprel2.TabIndex = 39
         Me.lbPz_strOprel2.Text = "Subquery"
@@ -433,9 +433,9 @@ Partial Class FRM__ISTP
         Me.edPz_strOprel2.Cursor = System.Windows.Forms.Cursors.Default
         Me.edPz_strOprel2.Location = New System.Drawing.Point(105, 56)
         Me.edPz_strOprel2.Name = "edPz_strOprel2"
-        Me.edPz_strOprel2.SOLNONEXDbField = ""
-        Me.edPz_strOprel2.SOLNONEXForzaVisZoom = False
-        Me.edPz_strOprel2.SOLNONEXOldValue = ""
+        Me.edPz_strOprel2.NTSDbField = ""
+        Me.edPz_strOprel2.NTSForzaVisZoom = False
+        Me.edPz_strOprel2.NTSOldValue = ""
         Me.edPz_strOprel2.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
         Me.edPz_strOprel2.Properties.AppearanceDisabled.Options.UseForeColor = True
         Me.edPz_strOprel2.Properties.AutoHeight = False
@@ -450,7 +450,7 @@ Partial Class FRM__ISTP
         Me.cmdOpNot.ImageText = ""
         Me.cmdOpNot.Location = New System.Drawing.Point(651, 219)
         Me.cmdOpNot.Name = "cmdOpNot"
-        Me.cmdOpNot.SOLNONEXContextMenu = Nothing
+        Me.cmdOpNot.NTSContextMenu = Nothing
         Me.cmdOpNot.Size = New System.Drawing.Size(58, 23)
         Me.cmdOpNot.TabIndex = 37
         Me.cmdOpNot.Text = "NOT"
@@ -460,7 +460,7 @@ Partial Class FRM__ISTP
         Me.cmdOpOr.ImageText = ""
         Me.cmdOpOr.Location = New System.Drawing.Point(651, 193)
         Me.cmdOpOr.Name = "cmdOpOr"
-        Me.cmdOpOr.SOLNONEXContextMenu = Nothing
+        Me.cmdOpOr.NTSContextMenu = Nothing
         Me.cmdOpOr.Size = New System.Drawing.Size(58, 23)
         Me.cmdOpOr.TabIndex = 36
         Me.cmdOpOr.Text = "OR"
@@ -470,7 +470,7 @@ Partial Class FRM__ISTP
         Me.cmdOpAnd.ImageText = ""
         Me.cmdOpAnd.Location = New System.Drawing.Point(651, 167)
         Me.cmdOpAnd.Name = "cmdOpAnd"
-        Me.cmdOpAnd.SOLNONEXContextMenu = Nothing
+        Me.cmdOpAnd.NTSContextMenu = Nothing
         Me.cmdOpAnd.Size = New System.Drawing.Size(58, 23)
         Me.cmdOpAnd.TabIndex = 35
         Me.cmdOpAnd.Text = "AND"
@@ -480,7 +480,7 @@ Partial Class FRM__ISTP
         Me.cmdChiudip.ImageText = ""
         Me.cmdChiudip.Location = New System.Drawing.Point(683, 141)
         Me.cmdChiudip.Name = "cmdChiudip"
-        Me.cmdChiudip.SOLNONEXContextMenu = Nothing
+        Me.cmdChiudip.NTSContextMenu = Nothing
         Me.cmdChiudip.Size = New System.Drawing.Size(26, 23)
         Me.cmdChiudip.TabIndex = 34
         Me.cmdChiudip.Text = ")"
@@ -490,7 +490,7 @@ Partial Class FRM__ISTP
         Me.cmdAprip.ImageText = ""
         Me.cmdAprip.Location = New System.Drawing.Point(651, 141)
         Me.cmdAprip.Name = "cmdAprip"
-        Me.cmdAprip.SOLNONEXContextMenu = Nothing
+        Me.cmdAprip.NTSContextMenu = Nothing
         Me.cmdAprip.Size = New System.Drawing.Size(26, 23)
         Me.cmdAprip.TabIndex = 33
         Me.cmdAprip.Text = "("
@@ -502,7 +502,7 @@ Partial Class FRM__ISTP
         Me.tsFiltri.SelectedTabPage = Me.SolnonexTabPage1
         Me.tsFiltri.Size = New System.Drawing.Size(640, 170)
         Me.tsFiltri.TabIndex = 6
-        Me.tsFiltri.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.SolnonexTabPage1, Me.SolnonexTabPage2, Me.SolnonexTabPage3, Me.SolnonexTabPage4})
+        Me.tsFiltri.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.SolnonexTabPage1, Me.NtsTabPage2, Me.NtsTabPage3, Me.NtsTabPage4})
         Me.tsFiltri.Text = "SolnonexTabControl1"
         '
         'SolnonexTabPage1
@@ -563,7 +563,7 @@ Partial Class FRM__ISTP
         Me.pnPag1.Cursor = System.Windows.Forms.Cursors.Default
         Me.pnPag1.Location = New System.Drawing.Point(0, 0)
         Me.pnPag1.Name = "pnPag1"
-        Me.pnPag1.SOLNONEXActiveTrasparency = True
+        Me.pnPag1.NTSActiveTrasparency = True
         Me.pnPag1.Size = New System.Drawing.Size(631, 140)
         Me.pnPag1.TabIndex = 6
         Me.pnPag1.Text = "SolnonexPanel1"
@@ -574,7 +574,7 @@ Partial Class FRM__ISTP
         Me.lbPz_Val1.BackColor = System.Drawing.Color.Transparent
         Me.lbPz_Val1.Location = New System.Drawing.Point(495, 9)
         Me.lbPz_Val1.Name = "lbPz_Val1"
-        Me.lbPz_Val1.SOLNONEXDbField = ""
+        Me.lbPz_Val1.NTSDbField = ""
         Me.lbPz_Val1.Size = New System.Drawing.Size(73, 13)
         Me.lbPz_Val1.TabIndex = 45
         Me.lbPz_Val1.Text = "Valore Campo"
@@ -587,7 +587,7 @@ Partial Class FRM__ISTP
         Me.lbPz_Op1.BackColor = System.Drawing.Color.Transparent
         Me.lbPz_Op1.Location = New System.Drawing.Point(415, 9)
         Me.lbPz_Op1.Name = "lbPz_Op1"
-        Me.lbPz_Op1.SOLNONEXDbField = ""
+        Me.lbPz_Op1.NTSDbField = ""
         Me.lbPz_Op1.Size = New System.Drawing.Size(57, 13)
         Me.lbPz_Op1.TabIndex = 44
         Me.lbPz_Op1.Text = "Operatore"
@@ -600,7 +600,7 @@ Partial Class FRM__ISTP
         Me.lbPz_Tipo1.BackColor = System.Drawing.Color.Transparent
         Me.lbPz_Tipo1.Location = New System.Drawing.Point(329, 9)
         Me.lbPz_Tipo1.Name = "lbPz_Tipo1"
-        Me.lbPz_Tipo1.SOLNONEXDbField = ""
+        Me.lbPz_Tipo1.NTSDbField = ""
         Me.lbPz_Tipo1.Size = New System.Drawing.Size(63, 13)
         Me.lbPz_Tipo1.TabIndex = 43
         Me.lbPz_Tipo1.Text = "Tipo Campo"
@@ -613,7 +613,7 @@ Partial Class FRM__ISTP
         Me.lbPz_Column1.BackColor = System.Drawing.Color.Transparent
         Me.lbPz_Column1.Location = New System.Drawing.Point(185, 9)
         Me.lbPz_Column1.Name = "lbPz_Column1"
-        Me.lbPz_Column1.SOLNONEXDbField = ""
+        Me.lbPz_Column1.NTSDbField = ""
         Me.lbPz_Column1.Size = New System.Drawing.Size(70, 13)
         Me.lbPz_Column1.TabIndex = 42
         Me.lbPz_Column1.Text = "Nome Campo"
@@ -626,7 +626,7 @@ Partial Class FRM__ISTP
         Me.lb5.BackColor = System.Drawing.Color.Transparent
         Me.lb5.Location = New System.Drawing.Point(10, 118)
         Me.lb5.Name = "lb5"
-        Me.lb5.SOLNONEXDbField = ""
+        Me.lb5.NTSDbField = ""
         Me.lb5.Size = New System.Drawing.Size(13, 13)
         Me.lb5.TabIndex = 41
         Me.lb5.Text = "5"
@@ -639,7 +639,7 @@ Partial Class FRM__ISTP
         Me.lb4.BackColor = System.Drawing.Color.Transparent
         Me.lb4.Location = New System.Drawing.Point(10, 96)
         Me.lb4.Name = "lb4"
-        Me.lb4.SOLNONEXDbField = ""
+        Me.lb4.NTSDbField = ""
         Me.lb4.Size = New System.Drawing.Size(13, 13)
         Me.lb4.TabIndex = 40
         Me.lb4.Text = "4"
@@ -652,7 +652,7 @@ Partial Class FRM__ISTP
         Me.lb3.BackColor = System.Drawing.Color.Transparent
         Me.lb3.Location = New System.Drawing.Point(10, 74)
         Me.lb3.Name = "lb3"
-        Me.lb3.SOLNONEXDbField = ""
+        Me.lb3.NTSDbField = ""
         Me.lb3.Size = New System.Drawing.Size(13, 13)
         Me.lb3.TabIndex = 39
         Me.lb3.Text = "3"
@@ -665,7 +665,7 @@ Partial Class FRM__ISTP
         Me.lb2.BackColor = System.Drawing.Color.Transparent
         Me.lb2.Location = New System.Drawing.Point(10, 52)
         Me.lb2.Name = "lb2"
-        Me.lb2.SOLNONEXDbField = ""
+        Me.lb2.NTSDbField = ""
         Me.lb2.Size = New System.Drawing.Size(13, 13)
         Me.lb2.TabIndex = 38
         Me.lb2.Text = "2"
@@ -678,7 +678,7 @@ Partial Class FRM__ISTP
         Me.lb1.BackColor = System.Drawing.Color.Transparent
         Me.lb1.Location = New System.Drawing.Point(10, 30)
         Me.lb1.Name = "lb1"
-        Me.lb1.SOLNONEXDbField = ""
+        Me.lb1.NTSDbField = ""
         Me.lb1.Size = New System.Drawing.Size(13, 13)
         Me.lb1.TabIndex = 37
         Me.lb1.Text = "1"
@@ -690,7 +690,7 @@ Partial Class FRM__ISTP
         Me.cmdnFiltro5.ImageText = ""
         Me.cmdnFiltro5.Location = New System.Drawing.Point(596, 115)
         Me.cmdnFiltro5.Name = "cmdnFiltro5"
-        Me.cmdnFiltro5.SOLNONEXContextMenu = Nothing
+        Me.cmdnFiltro5.NTSContextMenu = Nothing
         Me.cmdnFiltro5.Size = New System.Drawing.Size(26, 20)
         Me.cmdnFiltro5.TabIndex = 36
         Me.cmdnFiltro5.Text = "5"
@@ -700,7 +700,7 @@ Partial Class FRM__ISTP
         Me.cmdnFiltro4.ImageText = ""
         Me.cmdnFiltro4.Location = New System.Drawing.Point(596, 93)
         Me.cmdnFiltro4.Name = "cmdnFiltro4"
-        Me.cmdnFiltro4.SOLNONEXContextMenu = Nothing
+        Me.cmdnFiltro4.NTSContextMenu = Nothing
         Me.cmdnFiltro4.Size = New System.Drawing.Size(26, 20)
         Me.cmdnFiltro4.TabIndex = 35
         Me.cmdnFiltro4.Text = "4"
@@ -710,7 +710,7 @@ Partial Class FRM__ISTP
         Me.cmdnFiltro3.ImageText = ""
         Me.cmdnFiltro3.Location = New System.Drawing.Point(596, 71)
         Me.cmdnFiltro3.Name = "cmdnFiltro3"
-        Me.cmdnFiltro3.SOLNONEXContextMenu = Nothing
+        Me.cmdnFiltro3.NTSContextMenu = Nothing
         Me.cmdnFiltro3.Size = New System.Drawing.Size(26, 20)
         Me.cmdnFiltro3.TabIndex = 34
         Me.cmdnFiltro3.Text = "3"
@@ -720,7 +720,7 @@ Partial Class FRM__ISTP
         Me.cmdnFiltro2.ImageText = ""
         Me.cmdnFiltro2.Location = New System.Drawing.Point(596, 49)
         Me.cmdnFiltro2.Name = "cmdnFiltro2"
-        Me.cmdnFiltro2.SOLNONEXContextMenu = Nothing
+        Me.cmdnFiltro2.NTSContextMenu = Nothing
         Me.cmdnFiltro2.Size = New System.Drawing.Size(26, 20)
         Me.cmdnFiltro2.TabIndex = 33
         Me.cmdnFiltro2.Text = "2"
@@ -730,7 +730,7 @@ Partial Class FRM__ISTP
         Me.cmdnFiltro1.ImageText = ""
         Me.cmdnFiltro1.Location = New System.Drawing.Point(596, 27)
         Me.cmdnFiltro1.Name = "cmdnFiltro1"
-        Me.cmdnFiltro1.SOLNONEXContextMenu = Nothing
+        Me.cmdnFiltro1.NTSContextMenu = Nothing
         Me.cmdnFiltro1.Size = New System.Drawing.Size(26, 20)
         Me.cmdnFiltro1.TabIndex = 32
         Me.cmdnFiltro1.Text = "1"
@@ -740,9 +740,9 @@ Partial Class FRM__ISTP
         Me.edPz_Val5.Cursor = System.Windows.Forms.Cursors.Default
         Me.edPz_Val5.Location = New System.Drawing.Point(498, 115)
         Me.edPz_Val5.Name = "edPz_Val5"
-        Me.edPz_Val5.SOLNONEXDbField = ""
-        Me.edPz_Val5.SOLNONEXForzaVisZoom = False
-        Me.edPz_Val5.SOLNONEXOldValue = ""
+        Me.edPz_Val5.NTSDbField = ""
+        Me.edPz_Val5.NTSForzaVisZoom = False
+        Me.edPz_Val5.NTSOldValue = ""
         Me.edPz_Val5.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
         Me.edPz_Val5.Properties.AppearanceDisabled.Options.UseForeColor = True
         Me.edPz_Val5.Properties.AutoHeight = False
@@ -757,9 +757,9 @@ Partial Class FRM__ISTP
         Me.edPz_Val4.Cursor = System.Windows.Forms.Cursors.Default
         Me.edPz_Val4.Location = New System.Drawing.Point(498, 93)
         Me.edPz_Val4.Name = "edPz_Val4"
-        Me.edPz_Val4.SOLNONEXDbField = ""
-        Me.edPz_Val4.SOLNONEXForzaVisZoom = False
-        Me.edPz_Val4.SOLNONEXOldValue = ""
+        Me.edPz_Val4.NTSDbField = ""
+        Me.edPz_Val4.NTSForzaVisZoom = False
+        Me.edPz_Val4.NTSOldValue = ""
         Me.edPz_Val4.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
         Me.edPz_Val4.Properties.AppearanceDisabled.Options.UseForeColor = True
         Me.edPz_Val4.Properties.AutoHeight = False
@@ -774,9 +774,9 @@ Partial Class FRM__ISTP
         Me.edPz_Val3.Cursor = System.Windows.Forms.Cursors.Default
         Me.edPz_Val3.Location = New System.Drawing.Point(498, 71)
         Me.edPz_Val3.Name = "edPz_Val3"
-        Me.edPz_Val3.SOLNONEXDbField = ""
-        Me.edPz_Val3.SOLNONEXForzaVisZoom = False
-        Me.edPz_Val3.SOLNONEXOldValue = ""
+        Me.edPz_Val3.NTSDbField = ""
+        Me.edPz_Val3.NTSForzaVisZoom = False
+        Me.edPz_Val3.NTSOldValue = ""
         Me.edPz_Val3.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
         Me.edPz_Val3.Properties.AppearanceDisabled.Options.UseForeColor = True
         Me.edPz_Val3.Properties.AutoHeight = False

@@ -191,7 +191,7 @@ Partial Public Class FRM__ISTP
         CType(Me.edPz_strOprel2.Properties,System.ComponentModel.ISupportInitialize).EndInit
         CType(Me.tsFiltri,System.ComponentModel.ISupportInitialize).EndInit
         Me.tsFiltri.ResumeLayout(false)
-        Me.NtsTabPage1.ResumeLayout(false)
+        Me.SolnonexTabPage1.ResumeLayout(false)
         CType(Me.pnPag1,System.ComponentModel.ISupportInitialize).EndInit
         Me.pnPag1.ResumeLayout(false)
         Me.pnPag1.PerformLayout

@@ -153,7 +153,7 @@ Partial Public Class FRM__ISTP
             edPz_strOprel2.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 130465186914735627, "Composizione relazionale filtri subquery"), 255)
 
             'File di stampa
-            edPz_Codform.SOLNONEXForzaVisZoom = False
+            edPz_Codform.NTSForzaVisZoom = False
             edPz_Codform.SOLNONEXSetRichiesto()
             edPz_Titstam.SOLNONEXSetParamZoom(".") 'Titolo STAM
             edPz_xlsfile.SOLNONEXSetParamZoom(".")

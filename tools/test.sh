@@ -1,0 +1,22 @@
+#!/bin/bash
+# Builds everything and runs every test: a throwaway PostgreSQL on 127.0.0.1 (tools/db.sh) and Xvfb.
+set -e
+cd "$(dirname "$0")/.."
+dotnet build tests/SytaVan.Tests.vbproj -v q -nologo
+dotnet build example/Example.vbproj -v q -nologo
+export SYTAVAN_DB=$(tools/db.sh)
+export MONO_IOMAP=all
+if [ -z "$DISPLAY" ]; then
+  Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 & XVFB=$!
+  export DISPLAY=:97
+  trap 'kill $XVFB' EXIT
+  sleep 1
+fi
+RUNNER=$(find "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')xunit.runner.console/2.9.3" -name xunit.console.exe -path '*net48*' | head -1)
+set +e
+mono "$RUNNER" tests/bin/Debug/net48/SytaVan.Tests.dll -noshadow -parallel none "$@" | tee /tmp/sytavan-test.out
+rc=${PIPESTATUS[0]}
+# The plain closing line: N passed, N failed.
+grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' /tmp/sytavan-test.out | tail -1 |
+  awk -F'[:,] *' '{ printf "%d passed, %d failed, %d skipped\n", $2-$4-$6-$8, $4+$6, $8 }'
+exit $rc
