@@ -328,13 +328,33 @@ Namespace SytaVan
             If oBarManager IsNot Nothing Then oBarManager.RunShortcut(Keys.F5)
         End Sub
 
-        Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
-            If keyData = Keys.F1 Then
+        Public Sub New()
+            KeyPreview = True
+        End Sub
+
+        ''' <summary>
+        ''' The keys a child form sends to itself. Mono's SendKeys turns function keys into letters, so
+        ''' a function key ("{F1}") goes to the active form's key handling; other keys to SendKeys.
+        ''' </summary>
+        Public NotInheritable Class SendKeys
+            Public Shared Sub SendWait(ByVal strKeys As String)
+                Dim frm As FRM__CHIL = TryCast(Form.ActiveForm, FRM__CHIL)
+                If frm IsNot Nothing AndAlso (strKeys Like "{F#}" OrElse strKeys Like "{F1#}") Then
+                    frm.OnKeyDown(New KeyEventArgs(CType([Enum].Parse(GetType(Keys), strKeys.Trim("{"c, "}"c)), Keys)))
+                Else
+                    System.Windows.Forms.SendKeys.SendWait(strKeys)
+                End If
+            End Sub
+        End Class
+
+        ''' <summary>F1 shows the form's help topic.</summary>
+        Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            If e.KeyData = Keys.F1 Then
+                e.Handled = True
                 NTSDialog.Mostra("Guida", "Guida in linea: " & Text & " (" & Name & ")", MessageBoxButtons.OK)
-                Return True
             End If
-            Return MyBase.ProcessCmdKey(msg, keyData)
-        End Function
+        End Sub
     End Class
 
 End Namespace

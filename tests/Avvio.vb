@@ -18,4 +18,28 @@ Public Class Avvio
                    Assert.Empty(Dialoghi)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub SenzaModuloNellaCartellaInitRiportaLErrore()
+        Esegui(Sub()
+                   Risposte.Enqueue(Premi("cmdOK"))
+                   Assert.Null(Apri("/nessuna/cartella"))
+                   Assert.Single(Dialoghi)
+                   Assert.StartsWith("Errore: ERRORE in fase di creazione Entity:" & vbCrLf & "|File BN__ISTP.dll non trovato", Dialoghi(0))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GuidaMostraLArgomentoEsciChiude()
+        Formati(1)
+        Esegui(Sub()
+                   Dim frm As FRM__ISTP = Apri()
+                   frm.edPz_Titstam.Focus()
+                   Risposte.Enqueue(Premi("cmdOK"))
+                   Clicca(frm, "tlbGuida")
+                   Assert.Equal({"Guida: Guida in linea: IMPOSTAZIONE STAMPE / VISUALIZZAZIONI PARAMETRICHE (FRM__ISTP)"}, Dialoghi)
+                   Clicca(frm, "tlbEsci")
+                   Assert.True(frm.IsDisposed OrElse Not frm.Visible)
+               End Sub)
+    End Sub
 End Class

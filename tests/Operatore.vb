@@ -83,7 +83,12 @@ Public Module Operatore
         Dim frm As New FRM__ISTP
         If Not frm.Init(New CLE__MENU With {.App = oApp}, New CLE__CLDP, DITTA) Then Return Nothing
         frm.Show()
-        Application.DoEvents()
+        ' The window manager makes it the active window, where the keys go.
+        For i As Integer = 1 To 200
+            Application.DoEvents()
+            If Form.ActiveForm Is frm Then Exit For
+            Thread.Sleep(10)
+        Next
         Return frm
     End Function
 
@@ -92,7 +97,10 @@ Public Module Operatore
         Dim btn As ToolStripItem = frm.Controls.OfType(Of Control).SelectMany(Function(c) c.Controls.OfType(Of ToolStrip)) _
                                       .SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)).First(Function(i) i.Name = strItem)
         btn.PerformClick()
-        Application.DoEvents()
+        For i As Integer = 1 To 10
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Next
     End Sub
 
     ''' <summary>Focuses the field and types the text, as the operator does.</summary>

@@ -7,9 +7,12 @@ dotnet build example/Example.vbproj -v q -nologo
 export SYTAVAN_DB=$(tools/db.sh)
 export MONO_IOMAP=all
 if [ -z "$DISPLAY" ]; then
-  Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 & XVFB=$!
-  export DISPLAY=:97
-  trap 'kill $XVFB' EXIT
+  export DISPLAY=:$((100 + $$ % 800))
+  Xvfb $DISPLAY -screen 0 1280x1024x24 >/dev/null 2>&1 & XVFB=$!
+  sleep 1
+  # A window manager gives the form the active window, where the keys that the form sends go.
+  matchbox-window-manager -use_titlebar no >/dev/null 2>&1 & WM=$!
+  trap 'kill $WM $XVFB' EXIT
   sleep 1
 fi
 RUNNER=$(find "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')xunit.runner.console/2.9.3" -name xunit.console.exe -path '*net48*' | head -1)
