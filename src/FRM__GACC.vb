@@ -83,15 +83,6 @@ Partial Public Class FRM__GACC
         End Try
     End Sub
 
-    ' While a name is being typed, Enter adds it instead of storing the list.
-    Public Overridable Sub edOperatore_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edOperatore.Enter
-        Me.AcceptButton = cmdAggiungi
-    End Sub
-
-    Public Overridable Sub edOperatore_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edOperatore.Leave
-        Me.AcceptButton = cmdOk
-    End Sub
-
     Public Overridable Sub cmdAggiungi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAggiungi.Click
         Try
             Dim strOperatore As String = edOperatore.Text.Trim
