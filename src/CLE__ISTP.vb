@@ -113,12 +113,18 @@ Public Class CLE__ISTP
     End Function
 
     ''' <summary>
-    ''' True while a change is pending, including a value the binding has pushed into a row still
-    ''' being edited.
+    ''' True while a row is new or deleted or holds a value other than the stored one, including a
+    ''' value the binding has pushed into a row still being edited.
     ''' </summary>
     Public ReadOnly Property RecordIsChanged As Boolean
         Get
-            Return dsShared.HasChanges OrElse dsShared.Tables("PARSTAG").Rows.Cast(Of DataRow).Any(Function(r) r.HasVersion(DataRowVersion.Proposed))
+            For Each r As DataRow In dsShared.Tables("PARSTAG").Rows
+                If r.RowState = DataRowState.Added OrElse r.RowState = DataRowState.Deleted Then Return True
+                For Each c As DataColumn In r.Table.Columns
+                    If r.HasVersion(DataRowVersion.Original) AndAlso Not Object.Equals(r(c, DataRowVersion.Original), r(c)) Then Return True
+                Next
+            Next
+            Return False
         End Get
     End Property
 

@@ -121,8 +121,8 @@ End Namespace
 Namespace DevExpress.XtraEditors
 
     ''' <summary>
-    ''' A text box; when its Properties hold an editor button, a small button at its right edge
-    ''' raises ButtonClick with the text box focused.
+    ''' A text box; the editor button of its Properties, once shown, sits at its right edge and raises
+    ''' ButtonClick with the text box focused.
     ''' </summary>
     Public Class TextEdit
         Inherits TextBox
@@ -135,9 +135,9 @@ Namespace DevExpress.XtraEditors
             Properties.Owner = Me
         End Sub
 
-        Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
-            MyBase.OnHandleCreated(e)
-            If btnEditor Is Nothing AndAlso Properties.Buttons.Count > 0 AndAlso Not Multiline Then
+        Protected Sub MostraPulsante(ByVal bMostra As Boolean)
+            If btnEditor Is Nothing Then
+                If Not bMostra OrElse Properties.Buttons.Count = 0 Then Return
                 btnEditor = New Button With {.Text = "...", .Width = 18, .Dock = DockStyle.Right, .TabStop = False, .Cursor = Cursors.Default}
                 AddHandler btnEditor.Click, Sub()
                                                 Focus()
@@ -145,6 +145,7 @@ Namespace DevExpress.XtraEditors
                                             End Sub
                 Controls.Add(btnEditor)
             End If
+            btnEditor.Visible = bMostra
         End Sub
     End Class
 

@@ -226,6 +226,7 @@ Namespace SytaVan
         Public dttSmartArt As New DataTable
         Friend oBarManager As DevExpress.XtraBars.BarManager
         Private dcLegato As BindingSource
+        Private dtLegata As DataTable
 
         ''' <summary>The child forms call the string function Left unqualified: the form's Left property must not hide it.</summary>
         Public Shadows Function Left(ByVal strTesto As String, ByVal nLunghezza As Integer) As String
@@ -244,15 +245,32 @@ Namespace SytaVan
 
         ''' <summary>Binds each control whose NTSDbField is "table.column" to that column of bs.</summary>
         Public Sub NTSFormAddDataBinding(ByVal bs As BindingSource, ByVal oForm As Control)
+            Dim dt As DataTable = TryCast(bs.DataSource, DataTable)
+            If dt IsNot Nothing AndAlso dt IsNot dtLegata Then
+                AddHandler dt.ColumnChanged, Sub(s, e) RinfrescaCampi(e.Row, e.Column.ColumnName)
+                AddHandler dt.RowChanged, Sub(s, e) RinfrescaCampi(e.Row, "")
+                dtLegata = dt
+            End If
             dcLegato = bs
             For Each ctl As Control In Controlli(oForm)
                 Dim strCampo As String = Mid(NTSDbFieldDi(ctl), InStr(NTSDbFieldDi(ctl), ".") + 1)
                 If strCampo = "" Then Continue For
                 If TypeOf ctl Is ComboBox Then
-                    ctl.DataBindings.Add("SelectedValue", bs, strCampo, True, DataSourceUpdateMode.OnPropertyChanged)
+                    ctl.DataBindings.Add("EditValue", bs, strCampo, True, DataSourceUpdateMode.OnPropertyChanged)
                 Else
                     ctl.DataBindings.Add("Text", bs, strCampo, True, DataSourceUpdateMode.OnValidation, "")
                 End If
+            Next
+        End Sub
+
+        ''' <summary>A change made to the shown row in code (one column, or all: "") shows in its fields.</summary>
+        Private Sub RinfrescaCampi(ByVal dr As DataRow, ByVal strColonna As String)
+            Dim drv As DataRowView = TryCast(dcLegato.Current, DataRowView)
+            If drv Is Nothing OrElse drv.Row IsNot dr Then Return
+            For Each ctl As Control In Controlli(Me)
+                For Each b As Binding In ctl.DataBindings
+                    If b.DataSource Is dcLegato AndAlso (strColonna = "" OrElse String.Equals(b.BindingMemberInfo.BindingField, strColonna, StringComparison.OrdinalIgnoreCase)) Then b.ReadValue()
+                Next
             Next
         End Sub
 

@@ -15,7 +15,18 @@ Namespace SytaVan
 
         Public Property NTSDbField As String = ""
         Public Property NTSOldValue As String = ""
+        Private bForzaVisZoom As Boolean
+
+        ''' <summary>A field with a zoom shows the editor button.</summary>
         Public Property NTSForzaVisZoom As Boolean
+            Get
+                Return bForzaVisZoom
+            End Get
+            Set(ByVal value As Boolean)
+                bForzaVisZoom = value
+                MostraPulsante(value)
+            End Set
+        End Property
         Public Property Caption As String = ""
         Public Property Richiesto As Boolean
         Private strTooltip As String = ""
@@ -56,6 +67,14 @@ Namespace SytaVan
         Public Sub SOLNONEXSetParam(ByVal oMenu As CLE__MENU, ByVal strCaption As String, ByVal nMaxLength As Integer)
             Caption = strCaption
             Properties.MaxLength = nMaxLength
+        End Sub
+
+        ''' <summary>The field's own LostFocus handler may change the text: its value goes to the row after it.</summary>
+        Protected Overrides Sub OnLostFocus(ByVal e As EventArgs)
+            MyBase.OnLostFocus(e)
+            For Each b As Binding In DataBindings
+                b.WriteValue()
+            Next
         End Sub
 
         Public Sub SOLNONEXSetParamZoom(ByVal strZoom As String)
@@ -120,6 +139,31 @@ Namespace SytaVan
 
         Public Sub SOLNONEXSetParam(ByVal strCaption As String)
             Caption = strCaption
+        End Sub
+
+        Private oValore As Object
+        Private bImposta As Boolean
+        Public Event EditValueChanged As EventHandler
+
+        ''' <summary>
+        ''' The value held: the selected item's, or the value set that no item of the list has, which
+        ''' the combo keeps as it is.
+        ''' </summary>
+        Public Property EditValue As Object
+            Get
+                Return If(SelectedIndex >= 0, SelectedValue, oValore)
+            End Get
+            Set(ByVal value As Object)
+                oValore = value
+                bImposta = True
+                If value Is Nothing OrElse IsDBNull(value) Then SelectedIndex = -1 Else SelectedValue = value
+                bImposta = False
+            End Set
+        End Property
+
+        Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
+            MyBase.OnSelectedIndexChanged(e)
+            If Not bImposta Then RaiseEvent EditValueChanged(Me, e)
         End Sub
 
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
