@@ -36,14 +36,12 @@ Public Class CLD__ISTP
     End Function
 
     ''' <summary>
-    ''' Writes the pending deletes, updates and inserts of dt (rows of PARSTAG) in one transaction.
-    ''' Only the columns that the catalog lists for parstag are written; rows are found by their
-    ''' original key.
+    ''' Writes the pending deletes, updates and inserts of dt (rows of PARSTAG) in one transaction;
+    ''' rows are found by their original key.
     ''' </summary>
     Public Function SalvaParstag(ByVal dt As DataTable) As Boolean
         Using cn As NpgsqlConnection = ApriConnessione()
-            Dim colCatalogo As List(Of String) = ColonneTabella(cn, "parstag")
-            Dim colonne As List(Of DataColumn) = dt.Columns.Cast(Of DataColumn).Where(Function(c) colCatalogo.Contains(c.ColumnName.ToLower)).ToList
+            Dim colonne As List(Of DataColumn) = dt.Columns.Cast(Of DataColumn).ToList
             Dim strNomi As String = String.Join(", ", colonne.Select(Function(c) """" & c.ColumnName.ToLower & """"))
             Dim strValori As String = String.Join(", ", colonne.Select(Function(c, k) "@p" & k))
             Dim strSet As String = String.Join(", ", colonne.Select(Function(c, k) """" & c.ColumnName.ToLower & """ = @p" & k))
@@ -154,19 +152,6 @@ Public Class CLD__ISTP
 
     Private Function Quota(ByVal strNome As String) As String
         Return """" & strNome.Replace("""", """""") & """"
-    End Function
-
-    Private Function ColonneTabella(ByVal cn As NpgsqlConnection, ByVal strTabella As String) As List(Of String)
-        Dim lista As New List(Of String)
-        Using cmd As New NpgsqlCommand("SELECT column_name::text FROM information_schema.columns WHERE table_schema = current_schema() AND table_name = @tabella", cn)
-            cmd.Parameters.AddWithValue("tabella", strTabella)
-            Using rd As NpgsqlDataReader = cmd.ExecuteReader()
-                While rd.Read()
-                    lista.Add(rd.GetString(0))
-                End While
-            End Using
-        End Using
-        Return lista
     End Function
 
     ''' <summary>

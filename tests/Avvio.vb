@@ -42,4 +42,22 @@ Public Class Avvio
                    Assert.True(frm.IsDisposed OrElse Not frm.Visible)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ITastiEIlPulsanteDelCampoEseguonoLeVoci()
+        Formati(1, 2, 3)
+        Esegui(Sub()
+                   Dim frm As FRM__ISTP = Apri()
+                   Tasto("ctrl+u")
+                   Assert.Equal("3", frm.edPz_Codform.Text)
+                   Tasto("ctrl+r")
+                   Assert.Equal("2", frm.edPz_Codform.Text)
+                   Tasto("F2")
+                   Assert.True(frm.edPz_Codform.Enabled)
+                   Assert.Equal(3, frm.dcIstp.Position)
+                   Risposte.Enqueue(Premi("cmdAnnulla"))
+                   frm.edPz_Titstam.Controls.OfType(Of Button).Single.PerformClick()
+                   Assert.Equal({"Formati di stampa: "}, Dialoghi)
+               End Sub)
+    End Sub
 End Class

@@ -103,6 +103,15 @@ Public Module Operatore
         Next
     End Sub
 
+    ''' <summary>Presses the keys on the keyboard of the display (xdotool names: "F2", "ctrl+u").</summary>
+    Public Sub Tasto(ByVal strTasti As String)
+        Process.Start("xdotool", "key " & strTasti).WaitForExit()
+        For i As Integer = 1 To 20
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Next
+    End Sub
+
     ''' <summary>Focuses the field and types the text, as the operator does.</summary>
     Public Sub Digita(ByVal campo As Control, ByVal strTesto As String)
         campo.Focus()
