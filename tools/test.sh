@@ -16,10 +16,11 @@ if [ -z "$DISPLAY" ]; then
   sleep 1
 fi
 RUNNER=$(find "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')xunit.runner.console/2.9.3" -name xunit.console.exe -path '*net48*' | head -1)
+OUT=$(mktemp)
 set +e
-mono "$RUNNER" tests/bin/Debug/net48/SytaVan.Tests.dll -noshadow -parallel none "$@" | tee /tmp/sytavan-test.out
+mono "$RUNNER" tests/bin/Debug/net48/SytaVan.Tests.dll -noshadow -parallel none "$@" | tee "$OUT"
 rc=${PIPESTATUS[0]}
 # The plain closing line: N passed, N failed.
-grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' /tmp/sytavan-test.out | tail -1 |
+grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' "$OUT" | tail -1 |
   awk -F'[:,] *' '{ printf "%d passed, %d failed, %d skipped\n", $2-$4-$6-$8, $4+$6, $8 }'
 exit $rc
