@@ -86,22 +86,12 @@ Public Class CLD__ISTP
     ''' The company's highest stored code plus one (1 when it has none).
     ''' </summary>
     Public Function ProssimoCodice(ByVal strDitta As String) As Integer
-        Using cn As NpgsqlConnection = ApriConnessione()
-            Using cmd As New NpgsqlCommand("SELECT COALESCE(MAX(pz_codform), 0) + 1 FROM parstag WHERE codditt = @ditta", cn)
-                cmd.Parameters.AddWithValue("ditta", strDitta)
-                Return CInt(cmd.ExecuteScalar())
-            End Using
-        End Using
+        Return CInt(Leggi("SELECT COALESCE(MAX(pz_codform), 0) + 1 FROM parstag WHERE codditt = @ditta", "CODICE", New NpgsqlParameter("ditta", strDitta)).Rows(0)(0))
     End Function
 
     Public Function EsisteCodice(ByVal strDitta As String, ByVal nCodform As Integer) As Boolean
-        Using cn As NpgsqlConnection = ApriConnessione()
-            Using cmd As New NpgsqlCommand("SELECT COUNT(*) FROM parstag WHERE codditt = @ditta AND pz_codform = @codform", cn)
-                cmd.Parameters.AddWithValue("ditta", strDitta)
-                cmd.Parameters.AddWithValue("codform", nCodform)
-                Return CLng(cmd.ExecuteScalar()) > 0
-            End Using
-        End Using
+        Return Leggi("SELECT 1 FROM parstag WHERE codditt = @ditta AND pz_codform = @codform", "CODICE",
+                     New NpgsqlParameter("ditta", strDitta), New NpgsqlParameter("codform", nCodform)).Rows.Count > 0
     End Function
 
     ''' <summary>

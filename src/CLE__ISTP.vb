@@ -148,26 +148,27 @@ Public Class CLE__ISTP
 
     ''' <summary>
     ''' Puts the column picked in the lookup into filter i of the format strCodform; nothing when
-    ''' the pick was cancelled.
+    ''' the pick was cancelled. SalvaHlcpS does the same on subquery filter i.
     ''' </summary>
     Public Sub SalvaHlcp(ByVal i As Integer, ByVal strCodform As String)
-        If strParstagColumn = "" Then Exit Sub
-        Dim dr As DataRow = RigaFormato(strCodform)
-        If dr Is Nothing Then Exit Sub
-        dr("pz_descam" & i) = strParstagDescam
-        dr("pz_column" & i) = strParstagColumn
-        dr("pz_tipo" & i) = nParstagTipo
+        SalvaColonna(strCodform, "", i)
     End Sub
 
     Public Sub SalvaHlcpS(ByVal i As Integer, ByVal strCodform As String)
-        If strParstagColumn = "" Then Exit Sub
-        Dim dr As DataRow = RigaFormato(strCodform)
-        If dr Is Nothing Then Exit Sub
-        dr("pz_descams" & i) = strParstagDescam
-        dr("pz_columns" & i) = strParstagColumn
-        dr("pz_tipos" & i) = nParstagTipo
+        SalvaColonna(strCodform, "s", i)
     End Sub
 
+    Private Sub SalvaColonna(ByVal strCodform As String, ByVal strS As String, ByVal i As Integer)
+        Dim dr As DataRow = RigaFormato(strCodform)
+        If strParstagColumn = "" OrElse dr Is Nothing Then Exit Sub
+        dr("pz_descam" & strS & i) = strParstagDescam
+        dr("pz_column" & strS & i) = strParstagColumn
+        dr("pz_tipo" & strS & i) = nParstagTipo
+    End Sub
+
+    ''' <summary>
+    ''' Puts the value picked into value i (SalvaValoreS: subquery value i) of the format strCodform.
+    ''' </summary>
     Public Sub SalvaValore(ByVal i As Integer, ByVal strCodform As String, ByVal strValore As String)
         Dim dr As DataRow = RigaFormato(strCodform)
         If dr IsNot Nothing Then dr("pz_val" & i) = strValore

@@ -1,95 +1,27 @@
 ' Lookup of the company's print formats (code, title), opened by tlbZoom on the title field.
-Partial Public Class FRM__HLPZ
-    Inherits FRM__CHIL
+Public Class FRM__HLPZ
+    Inherits FRM__HLGR
 
-    Public oCleIstp As CLE__ISTP
-    Public WithEvents grdLista As DataGridView
-    Public WithEvents cmdOk As NTSButton
-    Public WithEvents cmdAnnulla As NTSButton
-
-    Public Function Init(ByRef Menu As CLE__MENU, ByRef Param As CLE__CLDP, Optional ByVal Ditta As String = "", Optional ByRef SharedControls As CLE__EVNT = Nothing) As Boolean
-        oMenu = Menu
-        oApp = oMenu.App
-        If Ditta <> "" Then DittaCorrente = Ditta Else DittaCorrente = oApp.Ditta
-        InitializeComponent()
-        Return True
-    End Function
-
-    Public Overridable Sub InitEntity(ByVal oCleIstp As CLE__ISTP)
-        Me.oCleIstp = oCleIstp
+    Public Overrides Sub InitEntity(ByVal oCleIstp As CLE__ISTP)
+        MyBase.InitEntity(oCleIstp)
         ' The caller tests strHlpzTitstam after the dialog: empty means nothing was picked.
         oCleIstp.strHlpzTitstam = ""
     End Sub
 
-    Private Sub InitializeComponent()
-        grdLista = New DataGridView
-        cmdOk = New NTSButton
-        cmdAnnulla = New NTSButton
-
-        grdLista.Name = "grdLista"
-        grdLista.SetBounds(8, 8, 464, 300)
-        grdLista.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right
-        grdLista.ReadOnly = True
-        grdLista.AllowUserToAddRows = False
-        grdLista.AllowUserToDeleteRows = False
-        grdLista.MultiSelect = False
-        grdLista.SelectionMode = DataGridViewSelectionMode.FullRowSelect
-        grdLista.RowHeadersVisible = False
-        grdLista.AutoGenerateColumns = False
-        grdLista.Columns.Add(New DataGridViewTextBoxColumn With {.Name = "pz_codform", .DataPropertyName = "pz_codform", .HeaderText = oApp.Tr(Me, 134100000000000001, "Codice"), .Width = 80})
-        grdLista.Columns.Add(New DataGridViewTextBoxColumn With {.Name = "pz_titstam", .DataPropertyName = "pz_titstam", .HeaderText = oApp.Tr(Me, 134100000000000002, "Titolo"), .AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill})
-
-        cmdOk.Name = "cmdOk"
-        cmdOk.Text = "&Ok"
-        cmdOk.SetBounds(316, 316, 75, 25)
-        cmdOk.Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
-
-        cmdAnnulla.Name = "cmdAnnulla"
-        cmdAnnulla.Text = "&Annulla"
-        cmdAnnulla.SetBounds(397, 316, 75, 25)
-        cmdAnnulla.Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
-        cmdAnnulla.DialogResult = DialogResult.Cancel
-
+    Protected Overrides Sub Intestazioni()
         Me.Name = "FRM__HLPZ"
         Me.Text = oApp.Tr(Me, 134100000000000003, "Formati di stampa")
-        Me.ClientSize = New Size(480, 349)
-        Me.StartPosition = FormStartPosition.CenterParent
-        Me.MinimizeBox = False
-        Me.MaximizeBox = False
-        Me.ShowInTaskbar = False
-        Me.Controls.AddRange(New Control() {grdLista, cmdOk, cmdAnnulla})
-        Me.AcceptButton = cmdOk
-        Me.CancelButton = cmdAnnulla
+        Colonna("pz_codform", oApp.Tr(Me, 134100000000000001, "Codice"), 80)
+        Colonna("pz_titstam", oApp.Tr(Me, 134100000000000002, "Titolo"), 360)
     End Sub
 
-    Public Overridable Sub FRM__HLPZ_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Try
-            grdLista.DataSource = oCleIstp.ElencoFormati()
-        Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
-        End Try
-    End Sub
+    Protected Overrides Function Righe() As DataTable
+        Return oCleIstp.ElencoFormati()
+    End Function
 
-    Public Overridable Sub Scegli()
-        Try
-            ' With no row to pick, OK closes the dialog as Cancel does.
-            If grdLista.CurrentRow Is Nothing Then Me.Close() : Exit Sub
-            Dim dr As DataRow = CType(grdLista.CurrentRow.DataBoundItem, DataRowView).Row
-            oCleIstp.nHlpzCodform = CInt(dr!pz_codform)
-            oCleIstp.strHlpzTitstam = dr!pz_titstam.ToString
-            Me.DialogResult = DialogResult.OK
-            Me.Close()
-        Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
-        End Try
-    End Sub
-
-    Public Overridable Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click
-        Scegli()
-    End Sub
-
-    Public Overridable Sub grdLista_CellDoubleClick(ByVal sender As System.Object, ByVal e As DataGridViewCellEventArgs) Handles grdLista.CellDoubleClick
-        If e.RowIndex >= 0 Then Scegli()
+    Protected Overrides Sub Scelta(ByVal dr As DataRow)
+        oCleIstp.nHlpzCodform = CInt(dr!pz_codform)
+        oCleIstp.strHlpzTitstam = dr!pz_titstam.ToString
     End Sub
 
 End Class

@@ -4,6 +4,7 @@ set -e
 cd "$(dirname "$0")/.."
 dotnet build tests/SytaVan.Tests.vbproj -v q -nologo
 dotnet build example/Example.vbproj -v q -nologo
+tools/db.sh stop
 export SYTAVAN_DB=$(tools/db.sh)
 export MONO_IOMAP=all
 if [ -z "$DISPLAY" ]; then
