@@ -77,7 +77,7 @@ Public Module Operatore
 
     ''' <summary>Opens the form as the example host does; Nothing when Init fails.</summary>
     Public Function Apri(Optional ByVal strServerDir As String = Nothing) As FRM__ISTP
-        Dim strDir As String = If(strServerDir, AppDomain.CurrentDomain.BaseDirectory)
+        Dim strDir As String = If(strServerDir, Path.GetDirectoryName(GetType(FRM__ISTP).Assembly.Location))
         Dim oApp As New CLE__APP With {.Ditta = DITTA, .ConnectionString = Db, .ServerDir = strDir, .NetDir = strDir,
                                        .ErrorLogFile = Path.Combine(Path.GetTempPath(), "sytavan-test.log")}
         Dim frm As New FRM__ISTP

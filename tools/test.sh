@@ -19,7 +19,8 @@ fi
 RUNNER=$(find "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')xunit.runner.console/2.9.3" -name xunit.console.exe -path '*net48*' | head -1)
 OUT=$(mktemp)
 set +e
-mono "$RUNNER" tests/bin/Debug/net48/SytaVan.Tests.dll -noshadow -parallel none "$@" | tee "$OUT"
+# One application domain: Mono's unloading of a second one can crash the runtime. A hung run is ended.
+timeout 1200 mono "$RUNNER" tests/bin/Debug/net48/SytaVan.Tests.dll -noshadow -noappdomain -parallel none "$@" | tee "$OUT"
 rc=${PIPESTATUS[0]}
 # The plain closing line: N passed, N failed.
 grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' "$OUT" | tail -1 |
