@@ -253,7 +253,8 @@ Namespace SytaVan
             End If
             dcLegato = bs
             For Each ctl As Control In Controlli(oForm)
-                Dim strCampo As String = Mid(NTSDbFieldDi(ctl), InStr(NTSDbFieldDi(ctl), ".") + 1)
+                Dim strDbField As String = NTSDbFieldDi(ctl)
+                Dim strCampo As String = Mid(strDbField, InStr(strDbField, ".") + 1)
                 If strCampo = "" Then Continue For
                 If TypeOf ctl Is ComboBox Then
                     ctl.DataBindings.Add("EditValue", bs, strCampo, True, DataSourceUpdateMode.OnPropertyChanged)

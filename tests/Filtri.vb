@@ -3,7 +3,7 @@ Imports Xunit
 ''' <summary>Issue 4: the filter composition.</summary>
 Public Class Filtri
 
-    Private Shared Sub Premi(ByVal frm As FRM__ISTP, ParamArray bottoni() As Button)
+    Private Shared Sub PremiBottoni(ByVal frm As FRM__ISTP, ParamArray bottoni() As Button)
         For Each cmd As Button In bottoni
             cmd.PerformClick()
         Next
@@ -15,15 +15,15 @@ Public Class Filtri
         Formati(1)
         Esegui(Sub()
                    Dim frm As FRM__ISTP = Apri()
-                   Premi(frm, frm.cmdnFiltro1, frm.cmdOpAnd, frm.cmdAprip, frm.cmdnFiltro3, frm.cmdOpOr, frm.cmdOpNot)
+                   PremiBottoni(frm, frm.cmdnFiltro1, frm.cmdOpAnd, frm.cmdAprip, frm.cmdnFiltro3, frm.cmdOpOr, frm.cmdOpNot)
                    frm.tsFiltri.SelectedTabPageIndex = 2
-                   Premi(frm, frm.cmdnFiltro12, frm.cmdChiudip)
+                   PremiBottoni(frm, frm.cmdnFiltro12, frm.cmdChiudip)
                    Assert.Equal("1 AND  (3 OR  NOT 12 )", frm.edPz_strOprel.Text)
                    frm.tsFiltri.SelectedTabPageIndex = 3
-                   Premi(frm, frm.cmdnFiltros2, frm.cmdOpAnd, frm.cmdAprip, frm.cmdOpNot, frm.cmdnFiltros5, frm.cmdChiudip, frm.cmdOpOr, frm.cmdnFiltros1)
+                   PremiBottoni(frm, frm.cmdnFiltros2, frm.cmdOpAnd, frm.cmdAprip, frm.cmdOpNot, frm.cmdnFiltros5, frm.cmdChiudip, frm.cmdOpOr, frm.cmdnFiltros1)
                    Assert.Equal("2 AND  ( NOT 5 ) OR 1", frm.edPz_strOprel2.Text)
                    Assert.Equal("1 AND  (3 OR  NOT 12 )", frm.edPz_strOprel.Text)
-                   Risposte.Enqueue(Operatore.Premi("cmdYes"))
+                   Risposte.Enqueue(Premi("cmdYes"))
                    Clicca(frm, "tlbSalva")
                End Sub)
         Assert.Equal("1 AND  (3 OR  NOT 12 )|2 AND  ( NOT 5 ) OR 1", Sql("SELECT pz_stroprel || '|' || pz_stroprel2 FROM parstag WHERE pz_codform = 1"))
@@ -40,7 +40,7 @@ Public Class Filtri
                    frm.tsFiltri.SelectedTabPageIndex = 3
                    Digita(frm.edPz_Vals1, "bianchi")
                    Assert.Equal({"ROSSI", "ZONA A", "BIANCHI"}, {frm.edPz_Val1.Text, frm.edPz_Val15.Text, frm.edPz_Vals1.Text})
-                   Risposte.Enqueue(Operatore.Premi("cmdYes"))
+                   Risposte.Enqueue(Premi("cmdYes"))
                    Clicca(frm, "tlbSalva")
                End Sub)
         Assert.Equal("ROSSI|ZONA A|BIANCHI", Sql("SELECT pz_val1 || '|' || pz_val15 || '|' || pz_vals1 FROM parstag WHERE pz_codform = 1"))
@@ -64,7 +64,7 @@ Public Class Filtri
                    Assert.Equal("NOT Cliente Italia Like R%", frm.edPz_strOprel.Tooltip)
                    frm.cbPz_Op1.SelectedValue = "<>"
                    Assert.Equal("NOT Cliente Italia <> R%", frm.edPz_strOprel.Tooltip)
-                   Risposte.Enqueue(Operatore.Premi("cmdNo"))
+                   Risposte.Enqueue(Premi("cmdNo"))
                    Clicca(frm, "tlbSuccessivo")
                    Assert.Equal("Cliente = ROSSI AND ( Zona <> 3 OR 10 )", frm.edPz_strOprel.Tooltip)
                End Sub)

@@ -97,7 +97,12 @@ Public Module Operatore
         Dim btn As ToolStripItem = frm.Controls.OfType(Of Control).SelectMany(Function(c) c.Controls.OfType(Of ToolStrip)) _
                                       .SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)).First(Function(i) i.Name = strItem)
         btn.PerformClick()
-        For i As Integer = 1 To 10
+        Attendi(10)
+    End Sub
+
+    ''' <summary>Lets the form handle its messages for n tens of milliseconds.</summary>
+    Private Sub Attendi(ByVal n As Integer)
+        For i As Integer = 1 To n
             Application.DoEvents()
             Thread.Sleep(10)
         Next
@@ -106,10 +111,7 @@ Public Module Operatore
     ''' <summary>Presses the keys on the keyboard of the display (xdotool names: "F2", "ctrl+u").</summary>
     Public Sub Tasto(ByVal strTasti As String)
         Process.Start("xdotool", "key " & strTasti).WaitForExit()
-        For i As Integer = 1 To 20
-            Application.DoEvents()
-            Thread.Sleep(10)
-        Next
+        Attendi(20)
     End Sub
 
     ''' <summary>Focuses the field and types the text, as the operator does.</summary>
