@@ -135,6 +135,42 @@ Namespace DevExpress.XtraEditors
             Properties.Owner = Me
         End Sub
 
+        ''' <summary>Setting the text of the focused field keeps the caret where it was: typing goes on after the last key.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(ByVal value As String)
+                Dim nCaret As Integer = SelectionStart
+                MyBase.Text = value
+                If Focused Then SelectionStart = Math.Min(nCaret, TextLength)
+            End Set
+        End Property
+
+        Private bUscitaFinestra As Boolean
+
+        ''' <summary>
+        ''' A focus loss that names no new focus window is the window's own (under Mono the window
+        ''' manager's late focus-out, or the window being destroyed): the field is not left, no LostFocus.
+        ''' </summary>
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            Const WM_KILLFOCUS As Integer = 8
+            If m.Msg <> WM_KILLFOCUS OrElse m.WParam <> IntPtr.Zero Then
+                MyBase.WndProc(m)
+                Return
+            End If
+            bUscitaFinestra = True
+            Try
+                MyBase.WndProc(m)
+            Finally
+                bUscitaFinestra = False
+            End Try
+        End Sub
+
+        Protected Overrides Sub OnLostFocus(ByVal e As EventArgs)
+            If Not bUscitaFinestra Then MyBase.OnLostFocus(e)
+        End Sub
+
         Protected Sub MostraPulsante(ByVal bMostra As Boolean)
             If btnEditor Is Nothing Then
                 If Not bMostra OrElse Properties.Buttons.Count = 0 Then Return

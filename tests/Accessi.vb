@@ -7,7 +7,7 @@ Public Class Accessi
     Private Function Aggiungi(ByVal strBottone As String, ParamArray nomi() As String) As Action(Of Form)
         Return Sub(dlg)
                    For Each strNome As String In nomi
-                       dlg.Controls.Find("edOperatore", True)(0).Text = strNome
+                       Digita(dlg.Controls.Find("edOperatore", True)(0), strNome)
                        Premi("cmdAggiungi")(dlg)
                    Next
                    Premi(strBottone)(dlg)

@@ -35,15 +35,15 @@ Public Class Filtri
         Esegui(Sub()
                    Dim frm As FRM__ISTP = Apri()
                    Digita(frm.edPz_Val1, "rossi")
-                   frm.tsFiltri.SelectedTabPageIndex = 2
-                   Digita(frm.edPz_Val15, "zona a")
+                   frm.tsFiltri.SelectedTabPageIndex = 1
+                   Digita(frm.edPz_Val10, "zona a")
                    frm.tsFiltri.SelectedTabPageIndex = 3
-                   Digita(frm.edPz_Vals1, "bianchi")
-                   Assert.Equal({"ROSSI", "ZONA A", "BIANCHI"}, {frm.edPz_Val1.Text, frm.edPz_Val15.Text, frm.edPz_Vals1.Text})
+                   Digita(frm.edPz_Vals3, "bianchi")
+                   Assert.Equal({"ROSSI", "ZONA A", "BIANCHI"}, {frm.edPz_Val1.Text, frm.edPz_Val10.Text, frm.edPz_Vals3.Text})
                    Risposte.Enqueue(Premi("cmdYes"))
                    Clicca(frm, "tlbSalva")
                End Sub)
-        Assert.Equal("ROSSI|ZONA A|BIANCHI", Sql("SELECT pz_val1 || '|' || pz_val15 || '|' || pz_vals1 FROM parstag WHERE pz_codform = 1"))
+        Assert.Equal("ROSSI|ZONA A|BIANCHI", Sql("SELECT pz_val1 || '|' || pz_val10 || '|' || pz_vals3 FROM parstag WHERE pz_codform = 1"))
     End Sub
 
     <Fact>

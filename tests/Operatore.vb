@@ -20,12 +20,29 @@ Public Module Operatore
     Private ReadOnly coda As New BlockingCollection(Of Action)
     Private thUi As Thread
     Private WithEvents tmRisposte As System.Windows.Forms.Timer
+    Private ReadOnly inRisposta As New HashSet(Of Form)
+
+    ''' <summary>
+    ''' The program's message loop gives Tab to the focused control's PreProcessMessage, which moves the
+    ''' focus; the tests' DoEvents doesn't, so this filter does it for them.
+    ''' </summary>
+    Private Class TastoTab
+        Implements IMessageFilter
+
+        Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            Const WM_KEYDOWN As Integer = &H100
+            If m.Msg <> WM_KEYDOWN OrElse CInt(m.WParam) <> Keys.Tab Then Return False
+            Dim ctl As Control = Control.FromChildHandle(m.HWnd)
+            Return ctl IsNot Nothing AndAlso ctl.PreProcessMessage(m)
+        End Function
+    End Class
 
     ''' <summary>Runs the test's steps on the UI thread.</summary>
     Public Sub Esegui(ByVal passi As Action)
         If thUi Is Nothing Then
             thUi = New Thread(Sub()
                                   tmRisposte = New System.Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
+                                  Application.AddMessageFilter(New TastoTab)
                                   For Each azione As Action In coda.GetConsumingEnumerable()
                                       azione()
                                   Next
@@ -56,10 +73,16 @@ Public Module Operatore
 
     Private Sub tmRisposte_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmRisposte.Tick
         Dim dlg As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
-        If dlg Is Nothing Then Return
+        ' A dialog is answered once: typing into it lets the timer tick again.
+        If dlg Is Nothing OrElse inRisposta.Contains(dlg) Then Return
         Dim lb As Control = dlg.Controls.Find("lbTesto", True).FirstOrDefault
         Dialoghi.Add(dlg.Text & ": " & If(lb Is Nothing, "", lb.Text))
-        If Risposte.Count > 0 Then Risposte.Dequeue()(dlg) Else dlg.DialogResult = DialogResult.Cancel
+        inRisposta.Add(dlg)
+        Try
+            If Risposte.Count > 0 Then Risposte.Dequeue()(dlg) Else dlg.DialogResult = DialogResult.Cancel
+        Finally
+            inRisposta.Remove(dlg)
+        End Try
     End Sub
 
     ''' <summary>An answer that presses the dialog's button.</summary>
@@ -70,7 +93,7 @@ Public Module Operatore
     ''' <summary>An answer that types into the dialog's field, then presses OK.</summary>
     Public Function Scrivi(ByVal strTesto As String) As Action(Of Form)
         Return Sub(dlg)
-                   dlg.Controls.Find("edTesto", True)(0).Text = strTesto
+                   Digita(dlg.Controls.Find("edTesto", True)(0), strTesto)
                    Premi("cmdOK")(dlg)
                End Sub
     End Function
@@ -114,11 +137,19 @@ Public Module Operatore
         Attendi(20)
     End Sub
 
-    ''' <summary>Focuses the field and types the text, as the operator does.</summary>
+    ''' <summary>Focuses the field, selects what it holds and types the text key by key on the display's keyboard, as the operator does.</summary>
     Public Sub Digita(ByVal campo As Control, ByVal strTesto As String)
+        For i As Integer = 1 To 200
+            If Form.ActiveForm Is campo.FindForm() Then Exit For
+            Attendi(1)
+        Next
         campo.Focus()
-        campo.Text = strTesto
-        Application.DoEvents()
+        CType(campo, TextBoxBase).SelectAll()
+        Process.Start("xdotool", "type --delay 15 -- """ & strTesto & """").WaitForExit()
+        For i As Integer = 1 To 200
+            Attendi(1)
+            If String.Equals(campo.Text, strTesto, StringComparison.OrdinalIgnoreCase) Then Exit For
+        Next
     End Sub
 
     Public Function Sql(ByVal strSql As String, ParamArray valori() As Object) As Object

@@ -104,7 +104,7 @@ Public Class Record
         Esegui(Sub()
                    Dim frm As FRM__ISTP = Apri()
                    Clicca(frm, "tlbNuovo")
-                   For Each strCodice As String In {"1", "10000"}
+                   For Each strCodice As String In {"1", "-1"}
                        Digita(frm.edPz_Codform, strCodice)
                        Risposte.Enqueue(Premi("cmdYes"))
                        Clicca(frm, "tlbSalva")
@@ -197,17 +197,21 @@ Public Class Record
         Esegui(Sub()
                    Dim frm As FRM__ISTP = Apri()
                    Dim esci = Function(strNome As String) As String
-                                  frm.edPz_Nomrpt.Focus()
-                                  frm.edPz_Nomrpt.Text = strNome
-                                  frm.edPz_Titstam.Focus()
-                                  Application.DoEvents()
+                                  Digita(frm.edPz_Nomrpt, strNome)
+                                  Tasto("Tab")
                                   Return frm.edPz_Nomrpt.Text
                               End Function
                    Assert.Equal({"ABC.RPT", "ABC.DOC", ""}, {esci("abc"), esci("ABC.DOC"), esci("*.RPT")})
                    Assert.Empty(Dialoghi)
                    Risposte.Enqueue(Premi("cmdOK"))
-                   esci("ABCDEFGHI")
+                   esci("abcdefghij")
                    Assert.Equal({"Errore: Il nome del File non deve superare gli 8 caratteri"}, Dialoghi)
+                   Assert.True(frm.edPz_Nomrpt.Focused)
+                   ' Esci shows the message at most once more, and the window closes.
+                   Risposte.Enqueue(Premi("cmdOK"))
+                   Clicca(frm, "tlbEsci")
+                   Assert.True(frm.IsDisposed)
+                   Assert.InRange(Dialoghi.Count, 1, 2)
                End Sub)
     End Sub
 End Class

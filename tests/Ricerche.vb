@@ -118,7 +118,7 @@ Public Class Ricerche
                    Assert.Equal("12", frm.edPz_Vals1.Text)
 
                    Risposte.Enqueue(Sub(dlg)
-                                        dlg.Controls.Find("edTesto", True)(0).Text = "99"
+                                        Digita(dlg.Controls.Find("edTesto", True)(0), "99")
                                         Premi("cmdCancel")(dlg)
                                     End Sub)
                    Clicca(frm, "tlbZoom")
