@@ -107,11 +107,7 @@ Public Module Operatore
         If Not frm.Init(New CLE__MENU With {.App = oApp}, New CLE__CLDP, DITTA) Then Return Nothing
         frm.Show()
         ' The window manager makes it the active window, where the keys go.
-        For i As Integer = 1 To 200
-            Application.DoEvents()
-            If Form.ActiveForm Is frm Then Exit For
-            Thread.Sleep(10)
-        Next
+        AttendiFinche(Function() Form.ActiveForm Is frm)
         Return frm
     End Function
 
@@ -131,6 +127,15 @@ Public Module Operatore
         Next
     End Sub
 
+    ''' <summary>Lets the form handle its messages until the condition holds, two seconds at most.</summary>
+    Private Sub AttendiFinche(ByVal condizione As Func(Of Boolean))
+        For i As Integer = 1 To 200
+            Application.DoEvents()
+            If condizione() Then Exit For
+            Thread.Sleep(10)
+        Next
+    End Sub
+
     ''' <summary>Presses the keys on the keyboard of the display (xdotool names: "F2", "ctrl+u").</summary>
     Public Sub Tasto(ByVal strTasti As String)
         Process.Start("xdotool", "key " & strTasti).WaitForExit()
@@ -139,17 +144,11 @@ Public Module Operatore
 
     ''' <summary>Focuses the field, selects what it holds and types the text key by key on the display's keyboard, as the operator does.</summary>
     Public Sub Digita(ByVal campo As Control, ByVal strTesto As String)
-        For i As Integer = 1 To 200
-            If Form.ActiveForm Is campo.FindForm() Then Exit For
-            Attendi(1)
-        Next
+        AttendiFinche(Function() Form.ActiveForm Is campo.FindForm())
         campo.Focus()
         CType(campo, TextBoxBase).SelectAll()
         Process.Start("xdotool", "type --delay 15 -- """ & strTesto & """").WaitForExit()
-        For i As Integer = 1 To 200
-            Attendi(1)
-            If String.Equals(campo.Text, strTesto, StringComparison.OrdinalIgnoreCase) Then Exit For
-        Next
+        AttendiFinche(Function() String.Equals(campo.Text, strTesto, StringComparison.OrdinalIgnoreCase))
     End Sub
 
     Public Function Sql(ByVal strSql As String, ParamArray valori() As Object) As Object
