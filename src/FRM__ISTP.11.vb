@@ -269,7 +269,7 @@ Partial Public Class FRM__ISTP
                 "MOVIVA.MI_CODVALU", _
                 "ORDLIST.OL_CODVALU", _
                 "PRIANA.PA_CODVALU", _
-                "PRINOT.PNCODVALU", _
+                "PRINOT.PN_CODVALU", _
                 "SCADEN.SC_CODVALU", _
                 "TESTMAG.TM_VALUTA", _
                 "TESTORD.TD_VALUTA", _
@@ -405,8 +405,8 @@ Partial Public Class FRM__ISTP
                 "MOVPRB.MM_CAUSALE2", _
                 "TABTPBF.TB_TCAUMAG", _
                 "TABTPBF.TB_TCAUTRA", _
-                "TESTMAG.TMCAUSALE", _
-                "TESTMAG.CAUSTRA", _
+                "TESTMAG.TM_CAUSALE", _
+                "TESTMAG.TM_CAUSTRA", _
                 "TESTORD.TD_CAMBIO", _
                 "TESTPRB.TM_CAUSALE", _
                 "TESTPRB.TM_CAUSTRA"

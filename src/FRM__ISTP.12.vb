@@ -125,7 +125,7 @@ Partial Public Class FRM__ISTP
 
                     ' PER VALUTA DELL'ANAGRAFICA
                 Case "ANAGRA.AN_VALUTA", "ARTVAL.AX_CODVALU", "CAMBI.WXCODVALU", "LISTINI.LC_CODVALU", "MOVIVA.MI_CODVALU", _
-                     "ORDLIST.OL_CODVALU", "PRIANA.PA_CODVALU", "PRINOT.PNCODVALU", "SCADEN.SC_CODVALU", "TESTMAG.TM_VALUTA", _
+                     "ORDLIST.OL_CODVALU", "PRIANA.PA_CODVALU", "PRINOT.PN_CODVALU", "SCADEN.SC_CODVALU", "TESTMAG.TM_VALUTA", _
                      "TESTORD.TD_VALUTA", "TESTPRB.TM_VALUTA"
                     NTSZOOM.ZoomStrIn("ZOOMTABVALU", DittaCorrente, ana)
                     If NTSZOOM.strIn <> getPz_Vals(i) And NTSZOOM.strIn <> "" Then setPz_Vals(i)
@@ -202,7 +202,7 @@ Partial Public Class FRM__ISTP
                     If NTSZOOM.strIn <> getPz_Vals(i) And NTSZOOM.strIn <> "" Then setPz_Vals(i)
 
                     ' PER LA CAUSALE DI MAGAZZINO
-                Case "MOVMAG.MM_CAUSALE", "MOVMAG.MM_CAUSALE2", "MOVPRB.MM_CAUSALE", "MOVPRB.MM_CAUSALE2", "TABTPBF.TB_TCAUMAG", "TABTPBF.TB_TCAUTRA", "TESTMAG.TMCAUSALE", "TESTMAG.CAUSTRA", "TESTORD.TD_CAMBIO", "TESTPRB.TM_CAUSALE", "TESTPRB.TM_CAUSTRA"
+                Case "MOVMAG.MM_CAUSALE", "MOVMAG.MM_CAUSALE2", "MOVPRB.MM_CAUSALE", "MOVPRB.MM_CAUSALE2", "TABTPBF.TB_TCAUMAG", "TABTPBF.TB_TCAUTRA", "TESTMAG.TM_CAUSALE", "TESTMAG.TM_CAUSTRA", "TESTORD.TD_CAMBIO", "TESTPRB.TM_CAUSALE", "TESTPRB.TM_CAUSTRA"
                     ' VIENE POSTO strCodPdc = "*" E nEscomp = -1 PER NON FARE DISCRIMINARE NESSUN VALORE PARTICOLARE
                     ana.strCodPdc = "*"
                     ana.nEscomp = -1

@@ -218,7 +218,7 @@ Partial Public Class FRM__ISTP
       '
       'cbPz_Tipos2
       '
-      Me.cbPz_Tipos2.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+      Me.cbPz_Tipos2.Cursor = System.Windows.Forms.Cursors.Default
       Me.cbPz_Tipos2.DataSource = Nothing
       Me.cbPz_Tipos2.DisplayMember = ""
       Me.cbPz_Tipos2.Location = New System.Drawing.Point(332, 49)
@@ -303,7 +303,7 @@ Partial Public Class FRM__ISTP
       '
       'edPz_Columns2
       '
-      Me.edPz_Columns2.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+      Me.edPz_Columns2.Cursor = System.Windows.Forms.Cursors.Default
       Me.edPz_Columns2.Location = New System.Drawing.Point(188, 49)
       Me.edPz_Columns2.Name = "edPz_Columns2"
       Me.edPz_Columns2.NTSDbField = ""
@@ -350,7 +350,7 @@ Partial Public Class FRM__ISTP
       '
       'edPz_Descams5
       '
-      Me.edPz_Descams5.Cursor = System.Windows.Forms.Cursors.Hand
+      Me.edPz_Descams5.Cursor = System.Windows.Forms.Cursors.Default
       Me.edPz_Descams5.Location = New System.Drawing.Point(23, 115)
       Me.edPz_Descams5.Name = "edPz_Descams5"
       Me.edPz_Descams5.NTSDbField = ""

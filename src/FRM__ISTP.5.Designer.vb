@@ -148,7 +148,7 @@ Partial Class FRM__ISTP
         Me.cbPz_Tipo3.Size = New System.Drawing.Size(78, 20)
         Me.cbPz_Tipo3.TabIndex = 19
         Me.cbPz_Tipo3.ValueMember = ""
-        Me.cbPz_Tipo2.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.cbPz_Tipo2.Cursor = System.Windows.Forms.Cursors.Default
         Me.cbPz_Tipo2.DataSource = Nothing
         Me.cbPz_Tipo2.DisplayMember = ""
         Me.cbPz_Tipo2.Location = New System.Drawing.Point(332, 49)
@@ -218,7 +218,7 @@ Partial Class FRM__ISTP
         Me.edPz_Column3.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.edPz_Column3.Size = New System.Drawing.Size(138, 20)
         Me.edPz_Column3.TabIndex = 14
-        Me.edPz_Column2.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.edPz_Column2.Cursor = System.Windows.Forms.Cursors.Default
         Me.edPz_Column2.Location = New System.Drawing.Point(188, 49)
         Me.edPz_Column2.Name = "edPz_Column2"
         Me.edPz_Column2.NTSDbField = ""
@@ -256,7 +256,7 @@ Partial Class FRM__ISTP
         Me.lbPz_Descam1.Text = "Descrizione Campo"
         Me.lbPz_Descam1.Tooltip = ""
         Me.lbPz_Descam1.UseMnemonic = False
-        Me.edPz_Descam5.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.edPz_Descam5.Cursor = System.Windows.Forms.Cursors.Default
         Me.edPz_Descam5.Location = New System.Drawing.Point(23, 115)
         Me.edPz_Descam5.Name = "edPz_Descam5"
         Me.edPz_Descam5.NTSDbField = ""

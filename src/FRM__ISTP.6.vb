@@ -48,7 +48,7 @@ Partial Public Class FRM__ISTP
 
             ' The source row is the one at the current position. If duplication fails, the
             ' position is left unchanged.
-            Dim dr As DataRow = dsIstp.Tables("PARSTAG").Rows(dcIstp.Position)
+            Dim dr As DataRow = CType(dcIstp.Current, DataRowView).Row
             If Not oCleIstp.Duplica(dr) Then Exit Sub
 
             ' The copy is appended, so moving to the last row shows it.

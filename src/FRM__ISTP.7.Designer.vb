@@ -9,7 +9,7 @@ Partial Class FRM__ISTP
         Me.edPz_Val14.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.edPz_Val14.Size = New System.Drawing.Size(92, 20)
         Me.edPz_Val14.TabIndex = 30
-        Me.edPz_Val13.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.edPz_Val13.Cursor = System.Windows.Forms.Cursors.Default
         Me.edPz_Val13.Location = New System.Drawing.Point(498, 71)
         Me.edPz_Val13.Name = "edPz_Val13"
         Me.edPz_Val13.NTSDbField = ""
@@ -219,7 +219,7 @@ Partial Class FRM__ISTP
         Me.edPz_Column14.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.edPz_Column14.Size = New System.Drawing.Size(138, 20)
         Me.edPz_Column14.TabIndex = 15
-        Me.edPz_Column13.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.edPz_Column13.Cursor = System.Windows.Forms.Cursors.Default
         Me.edPz_Column13.Location = New System.Drawing.Point(188, 71)
         Me.edPz_Column13.Name = "edPz_Column13"
         Me.edPz_Column13.NTSDbField = ""

@@ -166,6 +166,7 @@ Partial Public Class FRM__ISTP
 
             If Not oCleIstp.Apri(DittaCorrente, dsIstp) Then
                 Me.Close()
+                Return False
             End If
 
             dcIstp.DataSource = dsIstp.Tables("PARSTAG")
@@ -194,7 +195,7 @@ Partial Public Class FRM__ISTP
         Catch ex As Exception
             Dim StrErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
-        ' False is returned only when an exception was caught above.
+        ' False is returned when the entity could not open the settings, or when an exception was caught above.
         Return False
     End Function
 

@@ -128,6 +128,22 @@ Public Class Ricerche
     End Sub
 
     <Fact>
+    Public Sub SulleCausaliDiMagazzinoESullaValutaLaZoomDellHostGiusta()
+        Formati(1)
+        Sql("UPDATE parstag SET pz_descam1 = 'Causale', pz_column1 = 'TESTMAG.TM_CAUSALE', pz_descam2 = 'Causale trasf.', pz_column2 = 'TESTMAG.TM_CAUSTRA', " &
+            "pz_descam3 = 'Valuta', pz_column3 = 'PRINOT.PN_CODVALU', pz_descams1 = 'Causale', pz_columns1 = 'TESTMAG.TM_CAUSALE', " &
+            "pz_descams2 = 'Causale trasf.', pz_columns2 = 'TESTMAG.TM_CAUSTRA', pz_descams3 = 'Valuta', pz_columns3 = 'PRINOT.PN_CODVALU'")
+        Esegui(Sub()
+                   Dim frm As FRM__ISTP = Apri()
+                   For Each campo As Control In New Control() {frm.edPz_Val1, frm.edPz_Val2, frm.edPz_Val3, frm.edPz_Vals1, frm.edPz_Vals2, frm.edPz_Vals3}
+                       Fuoco(frm, If(campo.Name.StartsWith("edPz_Vals"), 3, 0), campo)
+                       Clicca(frm, "tlbZoom")
+                   Next
+                   Assert.Equal({"ZOOMTABCAUM", "ZOOMTABCAUM", "ZOOMTABVALU", "ZOOMTABCAUM", "ZOOMTABCAUM", "ZOOMTABVALU"}, Dialoghi.Select(Function(d) d.Split(":"c)(0)))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SulValoreSenzaDescrizioneNonApreNulla()
         Formati(1)
         Sql("UPDATE parstag SET pz_column2 = 'PARSTAG.PZ_TITSTAM', pz_columns2 = 'PARSTAG.PZ_TITSTAM'")
