@@ -79,7 +79,7 @@ Partial Public Class FRM__GACC
                 lstOperatori.Items.Add(strOperatore)
             Next
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -89,7 +89,7 @@ Partial Public Class FRM__GACC
             If strOperatore <> "" And Not lstOperatori.Items.Contains(strOperatore) Then lstOperatori.Items.Add(strOperatore)
             edOperatore.Text = ""
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -97,7 +97,7 @@ Partial Public Class FRM__GACC
         Try
             If lstOperatori.SelectedIndex >= 0 Then lstOperatori.Items.RemoveAt(lstOperatori.SelectedIndex)
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -111,7 +111,7 @@ Partial Public Class FRM__GACC
             Me.DialogResult = DialogResult.OK
             Me.Close()
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 

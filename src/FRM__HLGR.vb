@@ -75,7 +75,7 @@ Public MustInherit Class FRM__HLGR
         Try
             grdLista.DataSource = Righe()
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -87,7 +87,7 @@ Public MustInherit Class FRM__HLGR
             Me.DialogResult = DialogResult.OK
             Me.Close()
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 

@@ -486,11 +486,10 @@ Partial Public Class FRM__ISTP
             End Select
 
         Catch ex As Exception
-            Dim strError As String
             ' Any failure in a lookup, in the dialog or in saving is reported through GestError
             ' and not rethrown. The caller therefore always sees a normal return, and a save that
             ' failed part-way is not rolled back here.
-            strError = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         Finally
             ' Dispose runs whether the dialog was shown, skipped or failed, so the modal form is
             ' never left open for the garbage collector to reclaim.

@@ -279,7 +279,7 @@ Partial Public Class FRM__ISTP
             ' Errors from any zoom, from the picker or from the save are handled here and do not
             ' reach the caller, so a failed lookup leaves the parameter as it was before the
             ' failing step.
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         Finally
             ' The picker is disposed even when it was never shown, because it was created for
             ' every field; clearing the reference afterwards keeps the form from being used again

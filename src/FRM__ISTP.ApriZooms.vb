@@ -64,7 +64,7 @@ Partial Public Class FRM__ISTP
             End If
         Catch ex As Exception
             ' Errors are reported through GestError. The returned text is not used further.
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 

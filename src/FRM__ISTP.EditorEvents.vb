@@ -29,7 +29,7 @@ Partial Public Class FRM__ISTP
             ' The handler catches every exception so that nothing escapes into the Windows Forms
             ' message loop. Reporting and logging happen inside GestError, using the application's
             ' error info and log file.
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     ''' <summary>
@@ -40,7 +40,7 @@ Partial Public Class FRM__ISTP
             edPz_Val9.Text = edPz_Val9.Text.ToUpper
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     ''' <summary>
@@ -53,7 +53,7 @@ Partial Public Class FRM__ISTP
             edPz_Val10.Text = edPz_Val10.Text.ToUpper
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     ''' <summary>
@@ -64,7 +64,7 @@ Partial Public Class FRM__ISTP
             edPz_Val11.Text = edPz_Val11.Text.ToUpper
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub edPz_Val12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edPz_Val12.TextChanged
@@ -72,7 +72,7 @@ Partial Public Class FRM__ISTP
             edPz_Val12.Text = edPz_Val12.Text.ToUpper
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub edPz_Val13_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edPz_Val13.TextChanged
@@ -80,7 +80,7 @@ Partial Public Class FRM__ISTP
             edPz_Val13.Text = edPz_Val13.Text.ToUpper
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub edPz_Val14_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edPz_Val14.TextChanged
@@ -88,7 +88,7 @@ Partial Public Class FRM__ISTP
             edPz_Val14.Text = edPz_Val14.Text.ToUpper
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     ''' <summary>
@@ -100,7 +100,7 @@ Partial Public Class FRM__ISTP
             edPz_Val15.Text = edPz_Val15.Text.ToUpper
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -114,28 +114,28 @@ Partial Public Class FRM__ISTP
             ' text already upper case.
             edPz_Vals1.Text = edPz_Vals1.Text.ToUpper
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub edPz_Vals2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edPz_Vals2.TextChanged
         Try
             edPz_Vals2.Text = edPz_Vals2.Text.ToUpper
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub edPz_Vals3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edPz_Vals3.TextChanged
         Try
             edPz_Vals3.Text = edPz_Vals3.Text.ToUpper
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub edPz_Vals4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edPz_Vals4.TextChanged
         Try
             edPz_Vals4.Text = edPz_Vals4.Text.ToUpper
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     ''' <summary>
@@ -145,7 +145,7 @@ Partial Public Class FRM__ISTP
         Try
             edPz_Vals5.Text = edPz_Vals5.Text.ToUpper
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -157,7 +157,7 @@ Partial Public Class FRM__ISTP
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     ''' <summary>
@@ -167,91 +167,91 @@ Partial Public Class FRM__ISTP
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub edPz_Descam3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edPz_Descam3.TextChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub edPz_Descam4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edPz_Descam4.TextChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub edPz_Descam5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edPz_Descam5.TextChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub edPz_Descam6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edPz_Descam6.TextChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub edPz_Descam7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edPz_Descam7.TextChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub edPz_Descam8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edPz_Descam8.TextChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub edPz_Descam9_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edPz_Descam9.TextChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub edPz_Descam10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edPz_Descam10.TextChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub edPz_Descam11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edPz_Descam11.TextChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub edPz_Descam12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edPz_Descam12.TextChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub edPz_Descam13_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edPz_Descam13.TextChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub edPz_Descam14_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edPz_Descam14.TextChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     ''' <summary>
@@ -261,7 +261,7 @@ Partial Public Class FRM__ISTP
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -273,7 +273,7 @@ Partial Public Class FRM__ISTP
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     ''' <summary>
@@ -283,91 +283,91 @@ Partial Public Class FRM__ISTP
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub cbPz_Op3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbPz_Op3.SelectedIndexChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub cbPz_Op4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbPz_Op4.SelectedIndexChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub cbPz_Op5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbPz_Op5.SelectedIndexChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub cbPz_Op6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbPz_Op6.SelectedIndexChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub cbPz_Op7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbPz_Op7.SelectedIndexChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub cbPz_Op8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbPz_Op8.SelectedIndexChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub cbPz_Op9_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbPz_Op9.SelectedIndexChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub cbPz_Op10_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbPz_Op10.SelectedIndexChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub cbPz_Op11_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbPz_Op11.SelectedIndexChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub cbPz_Op12_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbPz_Op12.SelectedIndexChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub cbPz_Op13_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbPz_Op13.SelectedIndexChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub cbPz_Op14_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbPz_Op14.SelectedIndexChanged
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     ''' <summary>
@@ -377,7 +377,7 @@ Partial Public Class FRM__ISTP
         Try
             Me.EspandiFiltri()
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -391,7 +391,7 @@ Partial Public Class FRM__ISTP
             ' changing the argument would make two buttons run the same filter.
             Me.cmdnFiltro(1)
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     ''' <summary>
@@ -401,56 +401,56 @@ Partial Public Class FRM__ISTP
         Try
             Me.cmdnFiltro(2)
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub cmdnFiltro3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdnFiltro3.Click
         Try
             Me.cmdnFiltro(3)
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub cmdnFiltro4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdnFiltro4.Click
         Try
             Me.cmdnFiltro(4)
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub cmdnFiltro5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdnFiltro5.Click
         Try
             Me.cmdnFiltro(5)
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub cmdnFiltro6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdnFiltro6.Click
         Try
             Me.cmdnFiltro(6)
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub cmdnFiltro7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdnFiltro7.Click
         Try
             Me.cmdnFiltro(7)
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub cmdnFiltro8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdnFiltro8.Click
         Try
             Me.cmdnFiltro(8)
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub cmdnFiltro9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdnFiltro9.Click
         Try
             Me.cmdnFiltro(9)
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     ''' <summary>
@@ -460,7 +460,7 @@ Partial Public Class FRM__ISTP
         Try
             Me.cmdnFiltro(10)
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     ''' <summary>
@@ -472,7 +472,7 @@ Partial Public Class FRM__ISTP
             ' The argument must stay 11 to match cmdnFiltro11.
             Me.cmdnFiltro(11)
         Catch ex As System.Exception
-            Dim sTmp As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 

@@ -13,7 +13,7 @@ Partial Public Class FRM__ISTP
         Try
             edPz_strOprel.Tooltip = System.Text.RegularExpressions.Regex.Replace(edPz_strOprel.Text, "\d+", Function(m) CondizioneFiltro(m.Value))
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -33,7 +33,7 @@ Partial Public Class FRM__ISTP
                 Controls.Find("edPz_Columns" & i, True)(0).Enabled = False
             Next
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 

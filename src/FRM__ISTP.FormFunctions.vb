@@ -13,7 +13,7 @@ Partial Public Class FRM__ISTP
         Try
             cmdnFiltro(12)
         Catch ex As Exception
-            Dim StrErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -21,7 +21,7 @@ Partial Public Class FRM__ISTP
         Try
             cmdnFiltro(13)
         Catch ex As Exception
-            Dim StrErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -29,7 +29,7 @@ Partial Public Class FRM__ISTP
         Try
             cmdnFiltro(14)
         Catch ex As Exception
-            Dim StrErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -37,7 +37,7 @@ Partial Public Class FRM__ISTP
         Try
             cmdnFiltro(15)
         Catch ex As Exception
-            Dim StrErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -48,7 +48,7 @@ Partial Public Class FRM__ISTP
         Try
             cmdnFiltros(1)
         Catch ex As Exception
-            Dim StrErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -56,7 +56,7 @@ Partial Public Class FRM__ISTP
         Try
             cmdnFiltros(2)
         Catch ex As Exception
-            Dim StrErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -64,7 +64,7 @@ Partial Public Class FRM__ISTP
         Try
             cmdnFiltros(3)
         Catch ex As Exception
-            Dim StrErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -72,7 +72,7 @@ Partial Public Class FRM__ISTP
         Try
             cmdnFiltros(4)
         Catch ex As Exception
-            Dim StrErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -80,7 +80,7 @@ Partial Public Class FRM__ISTP
         Try
             cmdnFiltros(5)
         Catch ex As Exception
-            Dim StrErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -100,7 +100,7 @@ Partial Public Class FRM__ISTP
             End If
 
         Catch ex As Exception
-            Dim StrErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
 
     End Sub
@@ -116,7 +116,7 @@ Partial Public Class FRM__ISTP
                 If edPz_strOprel.Enabled Then edPz_strOprel.Focus()
             End If
         Catch ex As Exception
-            Dim StrErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -131,7 +131,7 @@ Partial Public Class FRM__ISTP
                 edPz_strOprel.Text = edPz_strOprel.Text & " AND "
             End If
         Catch ex As Exception
-            Dim StrErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -143,7 +143,7 @@ Partial Public Class FRM__ISTP
                 edPz_strOprel.Text = edPz_strOprel.Text & " OR "
             End If
         Catch ex As Exception
-            Dim StrErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -155,7 +155,7 @@ Partial Public Class FRM__ISTP
                 edPz_strOprel.Text = edPz_strOprel.Text & " NOT "
             End If
         Catch ex As Exception
-            Dim StrErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -193,7 +193,7 @@ Partial Public Class FRM__ISTP
             Return True
 
         Catch ex As Exception
-            Dim StrErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
         ' False is returned when the entity could not open the settings, or when an exception was caught above.
         Return False
@@ -201,7 +201,6 @@ Partial Public Class FRM__ISTP
 
     Public Overridable Sub ApriHlcp(ByVal i As Integer)
         Dim frm As FRM__HLCP = Nothing
-        Dim strErr As String
         Dim oCleHlcp As New CLE__CLDP
 
         Try
@@ -222,7 +221,7 @@ Partial Public Class FRM__ISTP
                 oCleIstp.SalvaHlcp(i, edPz_Codform.Text)
             End If
         Catch ex As Exception
-            strErr = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         Finally
             ' ShowDialog does not dispose the form when it closes, so it is disposed here on every
             ' path, including when an error is caught.

@@ -156,7 +156,7 @@ Partial Public Class FRM__ISTP
 
 			Me.NTSFormAddDataBinding(Me.dcIstp, Me)
 		Catch exc As Exception
-			Dim strRet As String = GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+			GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
 		End Try
 	End Sub
 
@@ -331,7 +331,7 @@ Partial Public Class FRM__ISTP
 			Me.cbPz_Tipos5.DisplayMember = "val"
 
 		Catch exc As Exception
-			Dim strRet As String = GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+			GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
 		End Try
 	End Sub
 
@@ -384,7 +384,7 @@ Partial Public Class FRM__ISTP
 			Return True
 
 		Catch exc As Exception
-			Dim strRet As String = GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+			GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
 		End Try
 	End Function
 
@@ -405,7 +405,7 @@ Partial Public Class FRM__ISTP
 				Me.edPz_strOprel.Focus()
 			End If
 		Catch exc As Exception
-			Dim strRet As String = GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+			GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
 		End Try
 	End Sub
 
@@ -419,7 +419,7 @@ Partial Public Class FRM__ISTP
 				Me.edPz_strOprel2.Focus()
 			End If
 		Catch exc As Exception
-			Dim strRet As String = GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+			GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
 		End Try
 	End Sub
 
@@ -443,7 +443,7 @@ Partial Public Class FRM__ISTP
 			Next
 
 		Catch exc As Exception
-			Dim strRet As String = GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+			GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
 		End Try
 	End Sub
 
@@ -491,7 +491,7 @@ Partial Public Class FRM__ISTP
 					getPz_Val = edPz_Val15.Text
 			End Select
 		Catch exc As Exception
-			Dim strRet As String = GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+			GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
 		End Try
 	End Function
 
@@ -515,7 +515,7 @@ Partial Public Class FRM__ISTP
 					getPz_Vals = edPz_Vals5.Text
 			End Select
 		Catch exc As Exception
-			Dim strRet As String = GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+			GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
 		End Try
 	End Function
 
@@ -558,7 +558,7 @@ Partial Public Class FRM__ISTP
 					Me.edPz_Val15.NTSTextDB = NTSZOOM.strIn
 			End Select
 		Catch exc As Exception
-			Dim strRet As String = GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+			GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
 		End Try
 	End Sub
 
@@ -581,7 +581,7 @@ Partial Public Class FRM__ISTP
 					Me.edPz_Vals5.NTSTextDB = NTSZOOM.strIn
 			End Select
 		Catch exc As Exception
-			Dim strRet As String = GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+			GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
 		End Try
 	End Sub
 

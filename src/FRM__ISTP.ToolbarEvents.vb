@@ -38,7 +38,7 @@ Partial Public Class FRM__ISTP
             GctlApplicaDefaultValue(False)
 
         Catch ex As Exception
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
     End Sub
 
@@ -55,7 +55,7 @@ Partial Public Class FRM__ISTP
             dcIstp.MoveLast()
 
         Catch ex As Exception
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
     End Sub
 
@@ -64,7 +64,7 @@ Partial Public Class FRM__ISTP
             Salva()
 
         Catch ex As Exception
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
     End Sub
 
@@ -106,7 +106,7 @@ Partial Public Class FRM__ISTP
             ' If the delete fails after the bindings were cleared, they are restored here so the
             ' form does not stay unbound.
             If bReloadRecord Then NTSFormAddDataBinding(dcIstp, Me)
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
     End Sub
 
@@ -155,7 +155,7 @@ Partial Public Class FRM__ISTP
         Catch ex As Exception
             ' If the restore fails after the bindings were cleared, they are restored here.
             If bReloadRecord Then NTSFormAddDataBinding(dcIstp, Me)
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
     End Sub
 
@@ -290,7 +290,7 @@ Partial Public Class FRM__ISTP
             End If
 
         Catch ex As Exception
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         Finally
             If Not frmZoom Is Nothing Then frmZoom.Dispose()
             frmZoom = Nothing
@@ -316,7 +316,7 @@ Partial Public Class FRM__ISTP
             frmACC.ShowDialog()
 
         Catch ex As Exception
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         Finally
             If Not frmACC Is Nothing Then frmACC.Dispose()
             frmACC = Nothing
@@ -334,7 +334,7 @@ Partial Public Class FRM__ISTP
             dcIstp.MoveFirst()
 
         Catch ex As Exception
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
     End Sub
 
@@ -345,7 +345,7 @@ Partial Public Class FRM__ISTP
             dcIstp.MovePrevious()
 
         Catch ex As Exception
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
     End Sub
 
@@ -356,7 +356,7 @@ Partial Public Class FRM__ISTP
             dcIstp.MoveNext()
 
         Catch ex As Exception
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
     End Sub
 
@@ -367,7 +367,7 @@ Partial Public Class FRM__ISTP
             dcIstp.MoveLast()
 
         Catch ex As Exception
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
     End Sub
 
@@ -381,7 +381,7 @@ Partial Public Class FRM__ISTP
             Me.Close()
 
         Catch ex As Exception
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
     End Sub
 
@@ -408,7 +408,7 @@ Partial Public Class FRM__ISTP
                 If edPz_Nomrpt.Text = "*.RPT" Or edPz_Nomrpt.Text = ".RPT" Then edPz_Nomrpt.Text = ""
             End If
         Catch ex As Exception
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
     End Sub
 
@@ -420,7 +420,7 @@ Partial Public Class FRM__ISTP
                 EspandiFiltri()
             End If
         Catch ex As Exception
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
     End Sub
 
@@ -431,7 +431,7 @@ Partial Public Class FRM__ISTP
             edPz_Val1.Text = edPz_Val1.Text.ToUpper
             EspandiFiltri()
         Catch ex As Exception
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
     End Sub
 
@@ -440,7 +440,7 @@ Partial Public Class FRM__ISTP
             edPz_Val2.Text = edPz_Val2.Text.ToUpper
             EspandiFiltri()
         Catch ex As Exception
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
     End Sub
 
@@ -449,7 +449,7 @@ Partial Public Class FRM__ISTP
             edPz_Val3.Text = edPz_Val3.Text.ToUpper
             EspandiFiltri()
         Catch ex As Exception
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
     End Sub
 
@@ -458,7 +458,7 @@ Partial Public Class FRM__ISTP
             edPz_Val4.Text = edPz_Val4.Text.ToUpper
             EspandiFiltri()
         Catch ex As Exception
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
     End Sub
 
@@ -467,7 +467,7 @@ Partial Public Class FRM__ISTP
             edPz_Val5.Text = edPz_Val5.Text.ToUpper
             EspandiFiltri()
         Catch ex As Exception
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
     End Sub
 
@@ -476,7 +476,7 @@ Partial Public Class FRM__ISTP
             edPz_Val6.Text = edPz_Val6.Text.ToUpper
             EspandiFiltri()
         Catch ex As Exception
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
     End Sub
 
@@ -485,7 +485,7 @@ Partial Public Class FRM__ISTP
             edPz_Val7.Text = edPz_Val7.Text.ToUpper
             EspandiFiltri()
         Catch ex As Exception
-            Dim sErrMsg As String = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
     End Sub
 
