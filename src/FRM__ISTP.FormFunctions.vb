@@ -201,7 +201,7 @@ Partial Public Class FRM__ISTP
 
     Public Overridable Sub ApriHlcp(ByVal i As Integer)
         Dim frm As FRM__HLCP = Nothing
-        Dim oCleHlcp As New CLE__CLDP
+        Dim oCldp As New CLE__CLDP
 
         Try
             frm = CType(NTSNewFormModal("FRM__HLCP"), FRM__HLCP)
@@ -210,7 +210,7 @@ Partial Public Class FRM__ISTP
             oCleIstp.strParstagDescam = ""
             oCleIstp.strParstagColumn = ""
             oCleIstp.nParstagTipo = 0
-            frm.Init(oMenu, oCleHlcp, DittaCorrente, Nothing)
+            frm.Init(oMenu, oCldp, DittaCorrente, Nothing)
             frm.InitEntity(oCleIstp)
             frm.ShowDialog()
             ' Tab page 3 stores the pick through SalvaHlcpS and every other tab through SalvaHlcp,

@@ -396,9 +396,9 @@ Partial Public Class FRM__ISTP
 	''' Appends the criterion number as text with no separator. With "1 AND " already in the field,
 	''' index 3 gives "1 AND 3". Two calls in a row, 1 then 2, give "12".
 	''' </summary>
-	Public Overridable Sub cmdnFiltro(ByVal strIndex As Integer)
+	Public Overridable Sub cmdnFiltro(ByVal nIndex As Integer)
 		Try
-			Me.edPz_strOprel.Text = edPz_strOprel.Text & NTSCStr(strIndex)
+			Me.edPz_strOprel.Text = edPz_strOprel.Text & NTSCStr(nIndex)
 			' Focus is moved only when the field is enabled, so a read-only expression is still
 			' extended but the cursor stays where it is.
 			If Me.edPz_strOprel.Enabled Then
@@ -412,9 +412,9 @@ Partial Public Class FRM__ISTP
 	''' <summary>
 	''' Same as cmdnFiltro, but for the second expression used by the five "s" criteria.
 	''' </summary>
-	Public Overridable Sub cmdnFiltros(ByVal strIndex As Integer)
+	Public Overridable Sub cmdnFiltros(ByVal nIndex As Integer)
 		Try
-			Me.edPz_strOprel2.Text = edPz_strOprel2.Text & NTSCStr(strIndex)
+			Me.edPz_strOprel2.Text = edPz_strOprel2.Text & NTSCStr(nIndex)
 			If Me.edPz_strOprel2.Enabled Then
 				Me.edPz_strOprel2.Focus()
 			End If

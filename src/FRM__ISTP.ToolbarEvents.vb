@@ -164,7 +164,7 @@ Partial Public Class FRM__ISTP
 #Region " Navigazione in lookup "
 
     Public Overridable Sub tlbZoom_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbZoom.ItemClick
-        Dim CldP As New CLE__CLDP
+        Dim oCldp As New CLE__CLDP
         Dim frmZoom As FRM__HLPZ = Nothing
 
         Try
@@ -172,7 +172,7 @@ Partial Public Class FRM__ISTP
             ' even when only the file dialog or another lookup is used.
             frmZoom = DirectCast(NTSNewFormModal("FRM__HLPZ"), FRM__HLPZ)
             If edPz_Titstam.Focused Then
-                frmZoom.Init(oMenu, CldP, DittaCorrente, Nothing)
+                frmZoom.Init(oMenu, oCldp, DittaCorrente, Nothing)
                 frmZoom.InitEntity(oCleIstp)
                 frmZoom.ShowDialog()
 
