@@ -57,8 +57,8 @@ Partial Public Class FRM__ISTP
                         Else
                             ' Any other column goes to the generic table lookup. It receives the
                             ' slot number, the text before the first dot, and the full column
-                            ' text. The literal slot number here always equals i.
-                            ApriZoomTabella(1, strTabella, strPzColumn)
+                            ' text.
+                            ApriZoomTabella(i, strTabella, strPzColumn)
                         End If
                     End If
                 ' Cases 2 to 15 repeat Case 1, each with its own edPz_ValN, edPz_DescamN and
@@ -75,7 +75,7 @@ Partial Public Class FRM__ISTP
                                 setPz_Val(i)
                             End If
                         Else
-                            ApriZoomTabella(2, strTabella, strPzColumn)
+                            ApriZoomTabella(i, strTabella, strPzColumn)
                         End If
                     End If
 
@@ -90,7 +90,7 @@ Partial Public Class FRM__ISTP
                                 setPz_Val(i)
                             End If
                         Else
-                            ApriZoomTabella(3, strTabella, strPzColumn)
+                            ApriZoomTabella(i, strTabella, strPzColumn)
                         End If
                     End If
 
@@ -105,7 +105,7 @@ Partial Public Class FRM__ISTP
                                 setPz_Val(i)
                             End If
                         Else
-                            ApriZoomTabella(4, strTabella, strPzColumn)
+                            ApriZoomTabella(i, strTabella, strPzColumn)
                         End If
                     End If
 
@@ -120,7 +120,7 @@ Partial Public Class FRM__ISTP
                                 setPz_Val(i)
                             End If
                         Else
-                            ApriZoomTabella(5, strTabella, strPzColumn)
+                            ApriZoomTabella(i, strTabella, strPzColumn)
                         End If
                     End If
 
@@ -135,7 +135,7 @@ Partial Public Class FRM__ISTP
                                 setPz_Val(i)
                             End If
                         Else
-                            ApriZoomTabella(6, strTabella, strPzColumn)
+                            ApriZoomTabella(i, strTabella, strPzColumn)
                         End If
                     End If
 
@@ -150,7 +150,7 @@ Partial Public Class FRM__ISTP
                                 setPz_Val(i)
                             End If
                         Else
-                            ApriZoomTabella(7, strTabella, strPzColumn)
+                            ApriZoomTabella(i, strTabella, strPzColumn)
                         End If
                     End If
 
@@ -165,7 +165,7 @@ Partial Public Class FRM__ISTP
                                 setPz_Val(i)
                             End If
                         Else
-                            ApriZoomTabella(8, strTabella, strPzColumn)
+                            ApriZoomTabella(i, strTabella, strPzColumn)
                         End If
                     End If
 
@@ -180,7 +180,7 @@ Partial Public Class FRM__ISTP
                                 setPz_Val(i)
                             End If
                         Else
-                            ApriZoomTabella(9, strTabella, strPzColumn)
+                            ApriZoomTabella(i, strTabella, strPzColumn)
                         End If
                     End If
 
@@ -195,7 +195,7 @@ Partial Public Class FRM__ISTP
                                 setPz_Val(i)
                             End If
                         Else
-                            ApriZoomTabella(10, strTabella, strPzColumn)
+                            ApriZoomTabella(i, strTabella, strPzColumn)
                         End If
                     End If
 
@@ -210,7 +210,7 @@ Partial Public Class FRM__ISTP
                                 setPz_Val(i)
                             End If
                         Else
-                            ApriZoomTabella(11, strTabella, strPzColumn)
+                            ApriZoomTabella(i, strTabella, strPzColumn)
                         End If
                     End If
 
@@ -225,7 +225,7 @@ Partial Public Class FRM__ISTP
                                 setPz_Val(i)
                             End If
                         Else
-                            ApriZoomTabella(12, strTabella, strPzColumn)
+                            ApriZoomTabella(i, strTabella, strPzColumn)
                         End If
                     End If
 
@@ -240,7 +240,7 @@ Partial Public Class FRM__ISTP
                                 setPz_Val(i)
                             End If
                         Else
-                            ApriZoomTabella(13, strTabella, strPzColumn)
+                            ApriZoomTabella(i, strTabella, strPzColumn)
                         End If
                     End If
 
@@ -255,7 +255,7 @@ Partial Public Class FRM__ISTP
                                 setPz_Val(i)
                             End If
                         Else
-                            ApriZoomTabella(14, strTabella, strPzColumn)
+                            ApriZoomTabella(i, strTabella, strPzColumn)
                         End If
                     End If
 
@@ -270,7 +270,7 @@ Partial Public Class FRM__ISTP
                                 setPz_Val(i)
                             End If
                         Else
-                            ApriZoomTabella(15, strTabella, strPzColumn)
+                            ApriZoomTabella(i, strTabella, strPzColumn)
                         End If
                     End If
 
