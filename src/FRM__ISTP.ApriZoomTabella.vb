@@ -477,10 +477,8 @@ Partial Public Class FRM__ISTP
                     Dim strCodice As String = oCleIstp.strHlvlValore
                     If strCodice <> "" Then
                         ' Unlike the lookup branches, this path saves any non-empty code without
-                        ' comparing it with the current value of slot i. The form code is read
-                        ' from edPz_Codform through a cast to TextEdit; if that control is not a
-                        ' TextEdit, the cast throws and the error handler below takes over.
-                        oCleIstp.SalvaValore(i, CType(edPz_Codform, TextEdit).Text, strCodice)
+                        ' comparing it with the current value of slot i.
+                        oCleIstp.SalvaValore(i, edPz_Codform.Text, strCodice)
                     End If
 
             End Select

@@ -464,8 +464,7 @@ Partial Public Class FRM__ISTP
         End Try
     End Sub
     ''' <summary>
-    ''' The buttons go up to 11, while the criteria rows above go up to 15. Numbers 12 to 15 have no
-    ''' button handler here.
+    ''' Same pattern, with argument 11.
     ''' </summary>
     Public Overridable Sub cmdnFiltro11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdnFiltro11.Click
         Try

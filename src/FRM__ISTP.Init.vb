@@ -64,7 +64,6 @@ Partial Public Class FRM__ISTP
 
         Dim OBJ As Object
         Dim strError As String
-        Dim rc As Boolean
 
         oMenu = Menu
         oApp = oMenu.App
@@ -102,11 +101,9 @@ Partial Public Class FRM__ISTP
         AddHandler oCleIstp.RemoteEvent, New NTSEventHandler(AddressOf GestisciEventiEntity)
 
         ' The RemoteEvent handler is attached above before this call, so events raised during Init
-        ' already reach GestisciEventiEntity.
-        rc = oCleIstp.Init(oApp, Me.NTSScript, oMenu.oCleComm, "", bRemoting, strRemoteServer, strRemotePort)
-
-        ' No message is shown here on failure; only False is returned.
-        If Not rc Then
+        ' already reach GestisciEventiEntity. No message is shown here on failure; only False is
+        ' returned.
+        If Not oCleIstp.Init(oApp, Me.NTSScript, oMenu.oCleComm, "", bRemoting, strRemoteServer, strRemotePort) Then
             Init = False
             Exit Function
         End If

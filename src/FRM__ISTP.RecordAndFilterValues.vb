@@ -363,10 +363,9 @@ Partial Public Class FRM__ISTP
 				If dlgRes = DialogResult.Cancel Then
 					Return False
 				ElseIf dlgRes = DialogResult.Yes Then
-					' An empty Then branch: only a failed save changes the flow, by returning
-					' False without touching the code field.
-					If oCleIstp.Salva(False) Then
-					Else
+					' Only a failed save changes the flow, by returning False without touching
+					' the code field.
+					If Not oCleIstp.Salva(False) Then
 						Return False
 					End If
 					' Once a saved row exists, the format code is locked so the key of a stored

@@ -13,10 +13,6 @@ Imports SytaVan.CLC__ENTPDC
 
 Partial Public Class FRM__ISTP
     Inherits FRM__CHIL
-#Region " Codice generato da Progettazione Windows Form "
-
-
-#End Region
 #Region " Eventi generati dai controlli "
 
 #Region " Toolbar "
@@ -181,7 +177,7 @@ Partial Public Class FRM__ISTP
                 If Not oCleIstp.strHlpzTitstam = "" Then posizionaAfterZoom(NTSCStr(oCleIstp.nHlpzCodform))
             End If
 
-            If edPz_xlsfile.Focused Or edPz_xlsfile.Focused Then
+            If edPz_xlsfile.Focused Then
                 Dim oFileDialog As New NTSOpenFileDialog
                 oFileDialog.CheckFileExists = True
                 oFileDialog.ShowReadOnly = False
