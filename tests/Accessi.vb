@@ -1,6 +1,6 @@
 Imports Xunit
 
-''' <summary>Issue 6: the operators allowed to use a format (tlbAccessi, FRM__GACC).</summary>
+''' <summary>The operators allowed to use a format (tlbAccessi, FRM__GACC).</summary>
 Public Class Accessi
 
     ''' <summary>An answer that adds the names one by one, then presses the button.</summary>

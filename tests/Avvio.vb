@@ -1,6 +1,6 @@
 Imports Xunit
 
-''' <summary>Issue 2: the start.</summary>
+''' <summary>The start.</summary>
 Public Class Avvio
 
     <Fact>

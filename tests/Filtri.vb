@@ -1,6 +1,6 @@
 Imports Xunit
 
-''' <summary>Issue 4: the filter composition.</summary>
+''' <summary>The filter composition.</summary>
 Public Class Filtri
 
     Private Shared Sub PremiBottoni(ByVal frm As FRM__ISTP, ParamArray bottoni() As Button)

@@ -1,6 +1,6 @@
 Imports Xunit
 
-''' <summary>Issue 3: the record jobs, run from the toolbar as the operator does.</summary>
+''' <summary>The record jobs, run from the toolbar as the operator does.</summary>
 Public Class Record
 
     Private Const SALVO As String = "Domanda: Salvo il formato di stampa?"

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports Xunit
 
-''' <summary>Issue 5: the lookups of F5 (tlbZoom) on the focused field.</summary>
+''' <summary>The lookups of F5 (tlbZoom) on the focused field.</summary>
 Public Class Ricerche
 
     ''' <summary>Focuses the field on its tab page, as the operator does before F5.</summary>
@@ -81,7 +81,7 @@ Public Class Ricerche
     <Fact>
     Public Sub SulValoreDiUnaColonnaIlValoreSceltoVaNelSuoFiltro()
         Formati(1, 2)
-        ' Subquery filter 1 has another column: the mended slip looked up that one and filled value 1.
+        ' Subquery filter 1 has another column: a zoom on value 3 must not look up that one or fill value 1.
         Sql("UPDATE parstag SET pz_descam3 = 'Codice', pz_column3 = 'PARSTAG.PZ_CODFORM', pz_descams2 = 'Ditta', pz_columns2 = 'PARSTAG.CODDITT', " &
             "pz_descams1 = 'Codice', pz_columns1 = 'PARSTAG.PZ_CODFORM' WHERE pz_codform = 1")
         Esegui(Sub()
@@ -111,7 +111,7 @@ Public Class Ricerche
                    Clicca(frm, "tlbZoom")
                    Assert.Equal("12", frm.edPz_Val1.Text)
 
-                   ' The same code as main value 1: the mended slip compared with that one and kept nothing.
+                   ' The same code as main value 1: the subquery value is compared with its own field, not with that one.
                    Fuoco(frm, 3, frm.edPz_Vals1)
                    Risposte.Enqueue(Scrivi("12"))
                    Clicca(frm, "tlbZoom")
