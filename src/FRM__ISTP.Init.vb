@@ -7,6 +7,10 @@ Partial Public Class FRM__ISTP
     Public WithEvents lbDisplayfiltri1 As SytaVan.NTSLabel
     Public WithEvents lbPz_strOprel2 As SytaVan.NTSLabel
     Public WithEvents edPz_strOprel2 As SytaVan.NTSTextBoxStr
+    ''' <summary>
+    ''' The fourth page repeats the row layout with an "s" suffix for up to five subquery
+    ''' conditions. These controls are separate from filters 1-5, even though the numbers match.
+    ''' </summary>
     Public WithEvents NtsTabPage4 As SytaVan.NTSTabPage
     Public WithEvents NtsPanel1 As SytaVan.NTSPanel
     Public WithEvents lbPz_Vals1 As SytaVan.NTSLabel

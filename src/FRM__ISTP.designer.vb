@@ -37,7 +37,6 @@ Partial Class FRM__ISTP
     Public WithEvents cmdChiudip As NTSButton
     Public WithEvents cmdAprip As NTSButton
     Public WithEvents tsFiltri As NTSTabControl
-    Public WithEvents NtsTabPage1 As NTSTabPage
     Public WithEvents pnPag1 As NTSPanel
     Public WithEvents lbPz_Val1 As NTSLabel
     Public WithEvents lbPz_Op1 As NTSLabel

@@ -76,20 +76,11 @@ Partial Public Class FRM__ISTP
     Private components As System.ComponentModel.IContainer
 
     ''' <summary>
-    ''' These are WithEvents fields, so Handles clauses follow whatever control is currently in the
+    ''' A WithEvents field, so Handles clauses follow whatever control is currently in the
     ''' field. Assigning a new control moves the handlers to it. Friend lets other code in the
-    ''' assembly reach the controls directly.
+    ''' assembly reach the control directly.
     ''' </summary>
-    Friend WithEvents SolnonexBarManager1 As SytaVan.NTSBarManager
     Friend WithEvents SolnonexTabPage1 As SytaVan.NTSTabPage
-    Friend WithEvents SolnonexTabPage2 As SytaVan.NTSTabPage
-    Friend WithEvents SolnonexTabPage3 As SytaVan.NTSTabPage
-    ''' <summary>
-    ''' The fourth page repeats the row layout with an "s" suffix for up to five subquery
-    ''' conditions. These controls are separate from filters 1-5, even though the numbers match.
-    ''' </summary>
-    Friend WithEvents SolnonexTabPage4 As SytaVan.NTSTabPage
-    Friend WithEvents SolnonexPanel1 As SytaVan.NTSPanel
 
     ''' <summary>
     ''' No setter is exposed, so only code inside this class can change the value. With the initial
